@@ -1,0 +1,7 @@
+Imports System.Security.Cryptography
+Module COMMONFUNC
+
+    Public Sub ErrorReports(ByVal sender As String, ByVal message As String, ByVal trace As String)
+    End Sub
+
+End Module

@@ -1,0 +1,4 @@
+Partial Public Class frmZalmeriaMain
+    Inherits System.Windows.Forms.Form
+
+End Class
