@@ -244,8 +244,8 @@ Partial Public Class frmZalmeriaMain
 
             ' The count is zero-padded so both digit images are always set, e.g. 7 becomes "07"
             ' and shows images 0 and 7.
-            Me.lblMin10.Image = Me.imgCountNum(CInt(Left(Me.strMin, 1)))
-            Me.lblMin1.Image = Me.imgCountNum(CInt(Right(Me.strMin, 1)))
+            Me.lblMin10.Image = Me.imgCountNum(CInt(Strings.Left(Me.strMin, 1)))
+            Me.lblMin1.Image = Me.imgCountNum(CInt(Strings.Right(Me.strMin, 1)))
         Catch exError As Exception
             Call ErrorReports("알리미벨:lblMinUP_Click", exError.Message, exError.StackTrace)
         End Try
@@ -267,8 +267,8 @@ Partial Public Class frmZalmeriaMain
             iCountMin = iCountMin - 1
             strMin = CStr(iCountMin).PadLeft(2, "0")
 
-            Me.lblMin10.Image = Me.imgCountNum(CInt(Left(Me.strMin, 1)))
-            Me.lblMin1.Image = Me.imgCountNum(CInt(Right(Me.strMin, 1)))
+            Me.lblMin10.Image = Me.imgCountNum(CInt(Strings.Left(Me.strMin, 1)))
+            Me.lblMin1.Image = Me.imgCountNum(CInt(Strings.Right(Me.strMin, 1)))
         Catch exError As Exception
             Call ErrorReports("알리미벨:lblMinDOWN_Click", exError.Message, exError.StackTrace)
         End Try
@@ -290,8 +290,8 @@ Partial Public Class frmZalmeriaMain
             iCountSec = iCountSec + 1
             strSec = CStr(iCountSec).PadLeft(2, "0")
 
-            Me.lblSec10.Image = Me.imgCountNum(CInt(Left(Me.strSec, 1)))
-            Me.lblSec1.Image = Me.imgCountNum(CInt(Right(Me.strSec, 1)))
+            Me.lblSec10.Image = Me.imgCountNum(CInt(Strings.Left(Me.strSec, 1)))
+            Me.lblSec1.Image = Me.imgCountNum(CInt(Strings.Right(Me.strSec, 1)))
         Catch exError As Exception
             Call ErrorReports("알리미벨:lblSecUP_Click", exError.Message, exError.StackTrace)
         End Try
@@ -313,8 +313,8 @@ Partial Public Class frmZalmeriaMain
             iCountSec = iCountSec - 1
             strSec = CStr(iCountSec).PadLeft(2, "0")
 
-            Me.lblSec10.Image = Me.imgCountNum(CInt(Left(Me.strSec, 1)))
-            Me.lblSec1.Image = Me.imgCountNum(CInt(Right(Me.strSec, 1)))
+            Me.lblSec10.Image = Me.imgCountNum(CInt(Strings.Left(Me.strSec, 1)))
+            Me.lblSec1.Image = Me.imgCountNum(CInt(Strings.Right(Me.strSec, 1)))
         Catch exError As Exception
             Call ErrorReports("알리미벨:lblSecDOWN_Click", exError.Message, exError.StackTrace)
         End Try
@@ -425,10 +425,10 @@ Partial Public Class frmZalmeriaMain
             strSec = CStr(iCountSec).PadLeft(2, "0")
             strMin = CStr(iCountMin).PadLeft(2, "0")
 
-            Me.lblSec10.Image = Me.imgCountNum(CInt(Left(Me.strSec, 1)))
-            Me.lblSec1.Image = Me.imgCountNum(CInt(Right(Me.strSec, 1)))
-            Me.lblMin10.Image = Me.imgCountNum(CInt(Left(Me.strMin, 1)))
-            Me.lblMin1.Image = Me.imgCountNum(CInt(Right(Me.strMin, 1)))
+            Me.lblSec10.Image = Me.imgCountNum(CInt(Strings.Left(Me.strSec, 1)))
+            Me.lblSec1.Image = Me.imgCountNum(CInt(Strings.Right(Me.strSec, 1)))
+            Me.lblMin10.Image = Me.imgCountNum(CInt(Strings.Left(Me.strMin, 1)))
+            Me.lblMin1.Image = Me.imgCountNum(CInt(Strings.Right(Me.strMin, 1)))
         Catch exError As Exception
             Call ErrorReports("알리미벨:Timer2_Tick", exError.Message, exError.StackTrace)
         End Try
