@@ -78,6 +78,8 @@ Public Class TdsServer
             End Using
         Catch ex As IOException
             ' The client went away.
+        Catch ex As Exception
+            Console.Error.WriteLine("TalriLinServer: " & ex.ToString())
         Finally
             client.Close()
         End Try
@@ -89,7 +91,7 @@ Public Class TdsServer
             Dim header As Byte() = ReadExactly(stream, 8)
             If header Is Nothing Then Return Nothing
             type = header(0)
-            Dim body As Byte() = ReadExactly(stream, (header(2) << 8 Or header(3)) - 8)
+            Dim body As Byte() = ReadExactly(stream, (CInt(header(2)) << 8 Or header(3)) - 8)
             message.Write(body, 0, body.Length)
             If (header(1) And 1) = 1 Then Return message.ToArray()
         Loop
