@@ -92,7 +92,7 @@ Namespace Microsoft.DirectX.AudioVideoPlayback
                 Dim samples As Integer = If(version = 3, 1152, 576)
                 Dim bitrate As Integer = If(version = 3, Mpeg1Bitrates(bitrateIndex), Mpeg2Bitrates(bitrateIndex)) * 1000
                 Dim padding As Integer = (data(pos + 2) >> 1) And 1
-                pos += samples \ 8 * bitrate \ sampleRate + padding
+                pos += (samples \ 8) * bitrate \ sampleRate + padding
                 seconds += samples / sampleRate
                 frames += 1
             End While

@@ -40,7 +40,8 @@ Friend Class Ui
             If index >= 0 AndAlso (isBox OrElse handlers(index).Key <> "MessageBox") Then
                 Dim act As Action(Of Form) = handlers(index).Value
                 handlers.RemoveAt(index)
-                act(form)
+                ' Posted, so that a message box that the action opens runs its own modal loop.
+                form.BeginInvoke(act, form)
             ElseIf isBox Then
                 form.DialogResult = DialogResult.OK
             End If
@@ -54,8 +55,8 @@ Friend Class Ui
     ''' <summary>Runs a private handler or method of a form, as its control's event would.</summary>
     Public Shared Function Run(ByVal target As Object, ByVal method As String, ParamArray args As Object()) As Object
         Dim info As MethodInfo = target.GetType().GetMethods(BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance) _
-            .First(Function(m) m.Name = method AndAlso m.GetParameters().Length = If(args.Length = 0, 2, args.Length))
-        If args.Length = 0 Then args = {target, EventArgs.Empty}
+            .First(Function(m) m.Name = method AndAlso (m.GetParameters().Length = args.Length OrElse (args.Length = 0 AndAlso m.GetParameters().Length = 2)))
+        If args.Length = 0 AndAlso info.GetParameters().Length = 2 Then args = {target, EventArgs.Empty}
         Try
             Return info.Invoke(target, args)
         Catch ex As TargetInvocationException
@@ -78,12 +79,40 @@ Friend Module Env
     Private server As TalriLinServer.TdsServer
     Public ServerStore As String
 
-    ''' <summary>Points the program at a fresh copy of data\zalmeria.mdb and returns its path.</summary>
+    Public Weather As WeatherServer.Weather
+
+    ''' <summary>The weather stand-in, reached as the http_proxy (set before the first web request).</summary>
+    Public Sub StartWeather()
+        If Weather Is Nothing Then
+            Weather = New WeatherServer.Weather()
+            Environment.SetEnvironmentVariable("http_proxy", "http://127.0.0.1:" & Weather.Start(0) & "/")
+        End If
+    End Sub
+
+    ''' <summary>Shows the main window on a fresh data file; with a bell set unless told otherwise.</summary>
+    Public Function MainWindow(ByVal ui As Ui, Optional ByVal withSet As Boolean = True) As TalriLin.frmZalmeriaMain
+        StartWeather()
+        FreshDataFile()
+        If withSet Then Data("INSERT INTO TB_TimeDiv (TimeDivTitle) VALUES ('벨 기본 구성')")
+        TalriLin.My.Settings.Reset()
+        Dim main As New TalriLin.frmZalmeriaMain()
+        main.Show()
+        Ui.Pump(100)
+        Return main
+    End Function
+
+    ''' <summary>Lays out the program's data folder next to the running executable (the test host's
+    ''' folder is Application.StartupPath), with a fresh copy of the shipped data file, and points the
+    ''' program at it.</summary>
     Public Function FreshDataFile() As String
-        Dim copy As String = Path.Combine(Path.GetTempPath(), "talrilin-" & Guid.NewGuid().ToString("N") & ".mdb")
-        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "data", "zalmeria.mdb"), copy)
-        TalriLin.DBCONN.dbconnServer = copy
-        Return copy
+        Dim shipped As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "data")
+        Dim folder As String = Path.Combine(Application.StartupPath, "data")
+        Directory.CreateDirectory(folder)
+        For Each file As String In Directory.GetFiles(shipped)
+            IO.File.Copy(file, Path.Combine(folder, Path.GetFileName(file)), True)
+        Next
+        TalriLin.DBCONN.dbconnServer = Application.StartupPath & "\data\zalmeria.mdb"
+        Return Path.Combine(folder, "zalmeria.mdb")
     End Function
 
     ''' <summary>Runs SQL directly on the data file.</summary>
@@ -106,7 +135,7 @@ Friend Module Env
     End Function
 
     Private Function Sqlite(ByVal file As String, ByVal sql As String) As Object
-        Using conn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & file)
+        Using conn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & file.Replace("\"c, "/"c))
             conn.Open()
             Using cmd As Mono.Data.Sqlite.SqliteCommand = conn.CreateCommand()
                 cmd.CommandText = sql
