@@ -17,6 +17,14 @@ Partial Public Class frmZalmeriaMain
         ' Saved at once so the popup setting is kept even if loading fails later.
         My.Settings.Save()
 
+        ' The normal size and position that FormCloseForce saved, once there are any.
+        If My.Settings.SizeWidth > 0 Then
+            Me.StartPosition = FormStartPosition.Manual
+            Me.Location = New Point(My.Settings.LocationX, My.Settings.LocationY)
+            Me.Size = New Size(My.Settings.SizeWidth, My.Settings.SizeHeight)
+        End If
+        If My.Settings.MaxFormTF Then Me.WindowState = FormWindowState.Maximized
+
         Dim i As Integer
         Try
             lblProgramName.Text = "알리미벨 Ver." & Application.ProductVersion

@@ -64,6 +64,36 @@ Friend Class Ui
         End Try
     End Function
 
+    Public Shared Function AllControls(ByVal parent As Control) As List(Of Control)
+        Dim all As New List(Of Control)
+        For Each child As Control In parent.Controls
+            all.Add(child)
+            all.AddRange(AllControls(child))
+        Next
+        Return all
+    End Function
+
+    ''' <summary>Reads a private field of a form.</summary>
+    Public Shared Function Field(ByVal target As Object, ByVal name As String) As Object
+        Return target.GetType().GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(target)
+    End Function
+
+    ''' <summary>What the program writes to standard error (the reports, and addresses with no browser) while action runs.</summary>
+    Public Shared Function StandardError(ByVal action As Action) As String
+        Dim saved As TextWriter = Console.Error
+        Dim captured As New StringWriter()
+        Console.SetError(captured)
+        Dim browser As String = Environment.GetEnvironmentVariable("BROWSER")
+        Environment.SetEnvironmentVariable("BROWSER", "/nonexistent/browser")
+        Try
+            action()
+        Finally
+            Console.SetError(saved)
+            Environment.SetEnvironmentVariable("BROWSER", browser)
+        End Try
+        Return captured.ToString()
+    End Function
+
     ''' <summary>Lets queued timer ticks and messages run for a while.</summary>
     Public Shared Sub Pump(ByVal milliseconds As Integer)
         Dim until As DateTime = DateTime.Now.AddMilliseconds(milliseconds)
@@ -90,11 +120,12 @@ Friend Module Env
     End Sub
 
     ''' <summary>Shows the main window on a fresh data file; with a bell set unless told otherwise.</summary>
-    Public Function MainWindow(ByVal ui As Ui, Optional ByVal withSet As Boolean = True) As TalriLin.frmZalmeriaMain
+    Public Function MainWindow(ByVal ui As Ui, Optional ByVal withSet As Boolean = True, Optional ByVal setup As Action = Nothing) As TalriLin.frmZalmeriaMain
         StartWeather()
         FreshDataFile()
         If withSet Then Data("INSERT INTO TB_TimeDiv (TimeDivTitle) VALUES ('벨 기본 구성')")
         TalriLin.My.Settings.Reset()
+        If setup IsNot Nothing Then setup()
         Dim main As New TalriLin.frmZalmeriaMain()
         main.Show()
         Ui.Pump(100)
