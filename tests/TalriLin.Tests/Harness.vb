@@ -110,12 +110,14 @@ Friend Module Env
     Public ServerStore As String
 
     Public Weather As WeatherServer.Weather
+    Public WeatherPort As Integer
 
     ''' <summary>The weather stand-in, reached as the http_proxy (set before the first web request).</summary>
     Public Sub StartWeather()
         If Weather Is Nothing Then
             Weather = New WeatherServer.Weather()
-            Environment.SetEnvironmentVariable("http_proxy", "http://127.0.0.1:" & Weather.Start(0) & "/")
+            WeatherPort = Weather.Start(0)
+            Environment.SetEnvironmentVariable("http_proxy", "http://127.0.0.1:" & WeatherPort & "/")
         End If
     End Sub
 
@@ -145,6 +147,11 @@ Friend Module Env
         TalriLin.DBCONN.dbconnServer = Application.StartupPath & "\data\zalmeria.mdb"
         Return Path.Combine(folder, "zalmeria.mdb")
     End Function
+
+    ''' <summary>Adds a time of bell set 1 for a weekday (0 is Sunday) at HH:mm, ringing bell 1.</summary>
+    Public Sub AddTime(ByVal weekday As Integer, ByVal time As String, Optional ByVal start As Boolean = True)
+        Data("INSERT INTO TB_TimeTable (TimeDiv, TableWeekday, TableTime, StartOrStop, BellDivIdx) VALUES (1, " & weekday & ", '2026-01-05 " & time & ":00', " & If(start, 1, 0) & ", 1)")
+    End Sub
 
     ''' <summary>Runs SQL directly on the data file.</summary>
     Public Function Data(ByVal sql As String) As Object
