@@ -73,9 +73,11 @@ Friend Class Ui
         Return all
     End Function
 
-    ''' <summary>Reads a private field of a form.</summary>
+    ''' <summary>Reads a private field of a form (or a protected WithEvents control of its base form).</summary>
     Public Shared Function Field(ByVal target As Object, ByVal name As String) As Object
-        Return target.GetType().GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(target)
+        Dim info As FieldInfo = target.GetType().GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance)
+        If info IsNot Nothing Then Return info.GetValue(target)
+        Return target.GetType().GetProperty(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(target)
     End Function
 
     ''' <summary>What the program writes to standard error (the reports, and addresses with no browser) while action runs.</summary>
