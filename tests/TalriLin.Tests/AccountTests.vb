@@ -18,13 +18,14 @@ Public Class AccountTests
             Dim login As TalriLin.frmZalmeriaLogin = LoginForm("academy01", "Academy#2026")
             login.chkUserIdSaveTF.Checked = True
             login.chkUserPwdSaveTF.Checked = True
+            Dim logRows As Long = CLng(Store("SELECT COUNT(*) FROM SysLog WHERE LoginUserID = 'academy01'"))
             Using ui As New Ui()
                 Ui.Run(login, "btnLogin_Click")
                 Assert.Empty(ui.Messages)
             End Using
             Assert.Equal(DialogResult.OK, login.DialogResult)
             Assert.Equal("한빛학원", TalriLin.VARS.VARS_COMPANY_TITLE)
-            Assert.Equal(1L, Store("SELECT COUNT(*) FROM SysLog WHERE LoginUserID = 'academy01'"))
+            Assert.Equal(logRows + 1, Store("SELECT COUNT(*) FROM SysLog WHERE LoginUserID = 'academy01'"))
 
             Dim again As New TalriLin.frmZalmeriaLogin()
             Ui.Run(again, "frmZalmeriaLogin_Load")

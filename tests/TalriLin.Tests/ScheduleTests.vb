@@ -119,10 +119,13 @@ Public Class ScheduleTests
             add(Today(), "03:30")
             add(tomorrow, "02:00")
             add(tomorrow, "05:00")
-            add(Today(), now.AddMinutes(-1).ToString("HH:mm"))
+            ' A bell of the current window that has passed is left out.
+            Dim past As DateTime = now.AddMinutes(-1)
+            Dim strict As Boolean = past.Date = now.Date AndAlso past.Hour > 3 AndAlso now < now.Date.AddHours(23).AddMinutes(59)
+            If strict Then add(Today(), past.ToString("HH:mm"))
             Ui.Run(main, "btnTodayRefresh_Click")
             Dim times As String() = main.lvToday.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(1).Text).ToArray()
-            If now.AddMinutes(-1).Hour > 3 AndAlso now.Hour < 23 Then
+            If strict Then
                 Assert.Equal({"23시 59분", "02시 00분"}, times)
             Else
                 Assert.Contains("02시 00분", times)
