@@ -239,43 +239,26 @@ Friend Class TdsReader
         Return Encoding.Unicode.GetString(Take([Byte]() * 2))
     End Function
 
-    ''' <summary>TYPE_INFO and value of a parameter.</summary>
+    ''' <summary>TYPE_INFO and value of a parameter: the types the program sends (Int, Bit, VarChar,
+    ''' Char, NVarChar).</summary>
     Public Function TypedValue(ByVal korean As Encoding) As Object
         Dim type As Byte = [Byte]()
         Select Case type
-            Case &H26, &H68, &H6D, &H6F ' INTN, BITN, FLTN, DATETIMN
+            Case &H26, &H68 ' INTN, BITN
                 [Byte]()
                 Dim length As Integer = [Byte]()
                 If length = 0 Then Return DBNull.Value
                 Dim value As Byte() = Take(length)
-                Select Case type
-                    Case &H68 : Return value(0) <> 0
-                    Case &H6D : Return If(length = 8, BitConverter.ToDouble(value, 0), CDbl(BitConverter.ToSingle(value, 0)))
-                    Case &H6F : Return New DateTime(1900, 1, 1).AddDays(BitConverter.ToInt32(value, 0)).AddMilliseconds(BitConverter.ToUInt32(value, 4) * 10 / 3)
-                    Case Else : Return If(length = 1, CLng(value(0)), If(length = 2, BitConverter.ToInt16(value, 0), If(length = 4, BitConverter.ToInt32(value, 0), BitConverter.ToInt64(value, 0))))
-                End Select
-            Case &HA7, &HAF, &HE7, &HEF ' VARCHAR, CHAR, NVARCHAR, NCHAR
-                Dim maxLength As Integer = Word()
+                If type = &H68 Then Return value(0) <> 0
+                Return If(length = 1, CLng(value(0)), If(length = 2, BitConverter.ToInt16(value, 0), If(length = 4, BitConverter.ToInt32(value, 0), BitConverter.ToInt64(value, 0))))
+            Case &HA7, &HAF, &HE7 ' VARCHAR, CHAR, NVARCHAR
+                Word()
                 Take(5) ' collation
-                Dim text As Encoding = If(type = &HE7 OrElse type = &HEF, Encoding.Unicode, korean)
-                If maxLength = &HFFFF Then Return PartiallyLengthPrefixed(text)
                 Dim length As Integer = Word()
                 If length = &HFFFF Then Return DBNull.Value
-                Return text.GetString(Take(length))
+                Return If(type = &HE7, Encoding.Unicode, korean).GetString(Take(length))
         End Select
         Throw New NotSupportedException("Parameter type 0x" & type.ToString("X2") & " is not supported.")
-    End Function
-
-    Private Function PartiallyLengthPrefixed(ByVal text As Encoding) As Object
-        Dim total As Long = BitConverter.ToInt64(Take(8), 0)
-        If total = -1 Then Return DBNull.Value
-        Dim value As New MemoryStream()
-        Do
-            Dim chunk As Integer = BitConverter.ToInt32(Take(4), 0)
-            If chunk = 0 Then Exit Do
-            value.Write(Take(chunk), 0, chunk)
-        Loop
-        Return text.GetString(value.ToArray())
     End Function
 End Class
 
