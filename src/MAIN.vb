@@ -13,6 +13,7 @@ Module MAIN
         If UBound(Process.GetProcessesByName(Process.GetCurrentProcess.ProcessName)) > 0 Then
             MsgBox("알림이벨이 이미 실행중입니다.", MsgBoxStyle.Exclamation)
             Application.Exit()
+            End
         End If
 
 
@@ -21,6 +22,7 @@ Module MAIN
                    "알리미벨의 정상적인 이용을 위해서 인터넷에 연결되어야 합니다." _
                    , MsgBoxStyle.Critical)
             Application.Exit()
+            End
         End If
 
         ' 윈도우시작 메뉴 설정
@@ -45,9 +47,11 @@ Module MAIN
                     Case "-1"
                         MsgBox("알림이벨 서버 점검중입니다.", MsgBoxStyle.Exclamation)
                         Application.Exit()
+                        End
                     Case "-2"
                     Case "1"
                         Application.Exit()
+                        End
                     Case Else
                         sqlconnServer = strResult
                 End Select
