@@ -1,8 +1,6 @@
 ' Stand-in for Managed DirectX's Microsoft.DirectX.AudioVideoPlayback.Audio. There is no sound
 ' device here: no sound is made. Duration is read from the file itself (WAV header, MP3 frame
 ' headers), and while it plays CurrentPosition follows the clock up to Duration.
-Imports System
-Imports System.IO
 
 Namespace Microsoft.DirectX.AudioVideoPlayback
 

@@ -1,7 +1,4 @@
 ' Stand-in for the maker's library NControlLibrary3 (which can't be had): its helper functions.
-Imports System.Data.SqlClient
-Imports System.Net
-Imports System.Net.Sockets
 
 Public Module DF
 

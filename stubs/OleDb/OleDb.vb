@@ -3,10 +3,6 @@
 ' placeholders bound by position in the order the parameters were added, WEEKDAY (Sunday is 1),
 ' HOUR and MINUTE, Boolean and Date columns, autonumber keys and a Data Source with backslashes.
 ' Compiled into the program so that these types win over System.Data's. Schema: zalmeria.sql.
-Imports System.Collections.Generic
-Imports System.Globalization
-Imports System.Text.RegularExpressions
-Imports Mono.Data.Sqlite
 
 Namespace Global.System.Data.OleDb
 

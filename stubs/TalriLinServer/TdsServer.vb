@@ -4,14 +4,6 @@
 ' Each procedure is plain SQL in procedures.sql, run on the SQLite store with the RPC's
 ' parameters bound by name; a failure goes back as an ERROR token, so it reaches the program as a
 ' SqlException.
-Imports System.Collections.Generic
-Imports System.IO
-Imports System.Net
-Imports System.Net.Sockets
-Imports System.Text
-Imports System.Text.RegularExpressions
-Imports System.Threading
-Imports Mono.Data.Sqlite
 
 Public Class TdsServer
     Private Shared ReadOnly Korean As Encoding = Encoding.GetEncoding(949)

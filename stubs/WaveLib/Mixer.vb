@@ -1,6 +1,5 @@
 ' Stand-in for WaveLib.AudioMixer on the Windows mixer. There is no mixer here: the wave-out line's
 ' volume and mute are kept in memory.
-Imports System.Collections.Generic
 
 Namespace WaveLib.AudioMixer
 

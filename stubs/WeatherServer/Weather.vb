@@ -1,14 +1,5 @@
 ' Stand-in for the weather web service: answers the weather URL, asked through the proxy setting,
 ' with the XML that the main window reads, for the woeid asked, from weather.txt.
-Imports System.Collections.Generic
-Imports System.Globalization
-Imports System.IO
-Imports System.Net
-Imports System.Net.Sockets
-Imports System.Security
-Imports System.Text
-Imports System.Text.RegularExpressions
-Imports System.Threading
 
 Public Class Weather
     Private ReadOnly rows As New Dictionary(Of String, String())

@@ -1,6 +1,5 @@
 ' Test helpers: answers the program's MsgBox and dialogs from a WinForms timer (it ticks inside their
 ' modal loops), runs the forms' private handlers, and lays out a fresh data file and vendor server.
-Imports System.Reflection
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
