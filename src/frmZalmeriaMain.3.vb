@@ -240,9 +240,10 @@ Partial Public Class frmZalmeriaMain
 
             With cmdSQL
                 ' The day runs from 04:00 to 03:59 of the next morning, so this query takes only
-                ' today's rows from hour 4 on. Rows before 04:00 are read by the second query,
-                ' using tomorrow's weekday. Access WEEKDAY gives Sunday as 1, so subtracting 1
-                ' matches TableWeekday 0 to 6 starting on Sunday.
+                ' the day's rows from hour 4 on. Before 04:00 the day is still the one that began
+                ' at 04:00 yesterday. Rows before 04:00 are read by the second query, using the
+                ' next weekday. Access WEEKDAY gives Sunday as 1, so subtracting 1 matches
+                ' TableWeekday 0 to 6 starting on Sunday.
                 .CommandText = "SELECT TableTime AS BellTime, StartOrStop, BellDivIdx " & _
                     "FROM TB_TimeTable " & _
                     "WHERE TableWeekday = WEEKDAY(@Today) - 1 AND HOUR(TableTime) > 3 AND TimeDiv=@TimeDiv " & _
@@ -251,7 +252,7 @@ Partial Public Class frmZalmeriaMain
                     .Clear()
                     ' OLE DB binds parameters by position, not by name. They must be added in the
                     ' order they appear in the SQL.
-                    .Add("@Today", OleDbType.Date).Value = Now()
+                    .Add("@Today", OleDbType.Date).Value = Now.AddHours(-4)
                     ' Needs a selected time division. With none, this line throws and the catch
                     ' below reports the error.
                     .Add("@TimeDiv", OleDbType.Integer).Value = DirectCast(cboTimeDiv.SelectedItem, COMBOLIST.clsMyList).CodeData
@@ -289,8 +290,9 @@ Partial Public Class frmZalmeriaMain
                         End If
 
                         ' Only bells strictly later than the current minute are listed. A bell set
-                        ' for the current minute is left out, and so are earlier bells.
-                        If ((CType(dr.Item("BellTime"), Date).Hour * 60) + _
+                        ' for the current minute is left out, and so are earlier bells. Before
+                        ' 04:00 all of these rows have passed.
+                        If Now.Hour > 3 AndAlso ((CType(dr.Item("BellTime"), Date).Hour * 60) + _
                                                 CType(dr.Item("BellTime"), Date).Minute) > ((Now.Hour * 60) + Now.Minute) Then
                             With lvToday.Items.Add(itemStr, itemImage)
                                 .UseItemStyleForSubItems = False
@@ -314,15 +316,15 @@ Partial Public Class frmZalmeriaMain
                 End If
                 dr.Close()
 
-                ' Same query for hours 0 to 3, but run against tomorrow's weekday. These rows are
-                ' added after today's, so the list stays in ringing order past midnight.
+                ' Same query for hours 0 to 3, but run against the next day's weekday. These rows
+                ' are added after the day's, so the list stays in ringing order past midnight.
                 .CommandText = "SELECT TableTime AS BellTime, StartOrStop, BellDivIdx " & _
                     "FROM TB_TimeTable " & _
                     "WHERE TableWeekday = WEEKDAY(@Today) - 1 AND HOUR(TableTime) < 4 AND TimeDiv=@TimeDiv " & _
                     "ORDER BY HOUR(TableTime), MINUTE(TableTime) "
                 With .Parameters
                     .Clear()
-                    .Add("@Today", OleDbType.Date).Value = Now.AddDays(+1)
+                    .Add("@Today", OleDbType.Date).Value = Now.AddHours(-4).AddDays(+1)
                     .Add("@TimeDiv", OleDbType.Integer).Value = DirectCast(cboTimeDiv.SelectedItem, COMBOLIST.clsMyList).CodeData
                 End With
 
@@ -348,8 +350,12 @@ Partial Public Class frmZalmeriaMain
                             itemStr = "파일 없음"
                         End If
 
-                        ' Early-morning rows from tomorrow are added without the time check,
-                        ' because they all come after now. Their day column is shown in blue.
+                        ' Early-morning rows of the next day are added without the time check
+                        ' before midnight, because they all come after now. From 00:00 to 03:59
+                        ' only those later than the current minute are listed. Their day column
+                        ' is shown in blue.
+                        If Now.Hour > 3 OrElse ((CType(dr.Item("BellTime"), Date).Hour * 60) + _
+                                                CType(dr.Item("BellTime"), Date).Minute) > ((Now.Hour * 60) + Now.Minute) Then
                         With lvToday.Items.Add(itemStr, itemImage)
                             .UseItemStyleForSubItems = False
                             .BackColor = itemBackColor
@@ -360,12 +366,13 @@ Partial Public Class frmZalmeriaMain
                             End With
                             .SubItems.Add(IIf(dr.Item("StartOrStop"), "1", "0")).BackColor = itemBackColor
                             .SubItems.Add(dr.Item("BellDivIdx")).BackColor = itemBackColor
-                            With .SubItems.Add((Now.AddDays(+1).Day & "일"))
+                            With .SubItems.Add((Now.AddHours(-4).AddDays(+1).Day & "일"))
                                 .ForeColor = Color.Blue
                                 .BackColor = itemBackColor
                             End With
 
                         End With
+                        End If
                     Loop
                 End If
                 dr.Close()

@@ -151,12 +151,31 @@ Friend Module Env
 
     ''' <summary>Adds a time of bell set 1 for a weekday (0 is Sunday) at HH:mm, ringing bell 1.</summary>
     Public Sub AddTime(ByVal weekday As Integer, ByVal time As String, Optional ByVal start As Boolean = True)
-        Data("INSERT INTO TB_TimeTable (TimeDiv, TableWeekday, TableTime, StartOrStop, BellDivIdx) VALUES (1, " & weekday & ", '2026-01-05 " & time & ":00', " & If(start, 1, 0) & ", 1)")
+        Data("INSERT INTO TB_TimeTable (TimeDiv, TableWeekday, TableTime, StartOrStop, BellDivIdx) VALUES (1, ?, ?, ?, 1)",
+             weekday, "2026-01-05 " & time & ":00", If(start, 1, 0))
     End Sub
 
-    ''' <summary>Runs SQL directly on the data file.</summary>
-    Public Function Data(ByVal sql As String) As Object
-        Return Sqlite(TalriLin.DBCONN.dbconnServer, sql)
+    ''' <summary>Adds a bell at a time under its calendar weekday: the weekday that today's list reads
+    ''' for it, since the list's day runs from 04:00 to 03:59 of the next morning.</summary>
+    Public Sub AddTime(ByVal time As DateTime, Optional ByVal start As Boolean = True)
+        AddTime(CInt(time.DayOfWeek), time.ToString("HH:mm"), start)
+    End Sub
+
+    ''' <summary>The current minute, once the minutes up to ahead fall in the list's day (a bell of
+    ''' 04:00 is not in the list of the day that ends then) and a few seconds of it remain.</summary>
+    Public Function ListMinute(Optional ByVal ahead As Integer = 0) As DateTime
+        Do
+            Dim now As DateTime = DateTime.Now
+            If now.Second < 55 AndAlso now.AddMinutes(ahead).AddHours(-4).Date = now.AddHours(-4).Date Then
+                Return now.Date.AddHours(now.Hour).AddMinutes(now.Minute)
+            End If
+            Ui.Pump(500)
+        Loop
+    End Function
+
+    ''' <summary>Runs SQL directly on the data file, with values bound to its ? in order.</summary>
+    Public Function Data(ByVal sql As String, ParamArray values As Object()) As Object
+        Return Sqlite(TalriLin.DBCONN.dbconnServer, sql, values)
     End Function
 
     ''' <summary>Starts the vendor server stand-in once, on a free port, with a fresh store.</summary>
@@ -169,15 +188,18 @@ Friend Module Env
     End Sub
 
     ''' <summary>Runs SQL directly on the server stand-in's store (as only a test may).</summary>
-    Public Function Store(ByVal sql As String) As Object
-        Return Sqlite(ServerStore, sql)
+    Public Function Store(ByVal sql As String, ParamArray values As Object()) As Object
+        Return Sqlite(ServerStore, sql, values)
     End Function
 
-    Private Function Sqlite(ByVal file As String, ByVal sql As String) As Object
+    Private Function Sqlite(ByVal file As String, ByVal sql As String, ByVal values As Object()) As Object
         Using conn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & file.Replace("\"c, "/"c))
             conn.Open()
             Using cmd As Mono.Data.Sqlite.SqliteCommand = conn.CreateCommand()
                 cmd.CommandText = sql
+                For Each value As Object In values
+                    cmd.Parameters.Add(New Mono.Data.Sqlite.SqliteParameter With {.Value = value})
+                Next
                 Return cmd.ExecuteScalar()
             End Using
         End Using

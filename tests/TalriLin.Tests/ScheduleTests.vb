@@ -1,9 +1,5 @@
 Public Class ScheduleTests
 
-    Private Shared Function Today() As Integer
-        Return CInt(DateTime.Now.DayOfWeek)
-    End Function
-
     <Fact>
     Public Sub FirstStartAsksForABellSet()
         Using ui As New Ui()
@@ -110,27 +106,20 @@ Public Class ScheduleTests
     Public Sub TodaysListRunsFromFourToFourAndShowsOnlyLaterBells()
         Using ui As New Ui()
             Dim main As TalriLin.frmZalmeriaMain = MainWindow(ui)
-            Dim now As DateTime = DateTime.Now
-            Dim tomorrow As Integer = CInt(now.AddDays(1).DayOfWeek)
-            Dim add = Sub(weekday As Integer, time As String)
-                          Data("INSERT INTO TB_TimeTable (TimeDiv, TableWeekday, TableTime, StartOrStop, BellDivIdx) VALUES (1, " & weekday & ", '2026-01-05 " & time & ":00', 1, 1)")
-                      End Sub
-            add(Today(), "23:59")
-            add(Today(), "03:30")
-            add(tomorrow, "02:00")
-            add(tomorrow, "05:00")
-            ' A bell of the current window that has passed is left out.
-            Dim past As DateTime = now.AddMinutes(-1)
-            Dim strict As Boolean = past.Date = now.Date AndAlso past.Hour > 3 AndAlso now < now.Date.AddHours(23).AddMinutes(59)
-            If strict Then add(Today(), past.ToString("HH:mm"))
+            Dim now As DateTime = ListMinute()
+            Dim day As DateTime = now.AddHours(-4).Date
+            ' The list's day runs from 04:00 to 03:59 of the next morning: its evening and early
+            ' morning, rows before and after it, and bells a minute before and after now, and a
+            ' minute after now tomorrow.
+            Dim bells As DateTime() = {day.AddHours(23).AddMinutes(59), day.AddDays(1).AddHours(2), day.AddHours(3.5),
+                                       day.AddDays(1).AddHours(5), now.AddMinutes(-1), now.AddMinutes(1), now.AddDays(1).AddMinutes(1)}
+            For Each bell As DateTime In bells
+                AddTime(bell)
+            Next
             Ui.Run(main, "btnTodayRefresh_Click")
-            Dim times As String() = main.lvToday.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(1).Text).ToArray()
-            If strict Then
-                Assert.Equal({"23시 59분", "02시 00분"}, times)
-            Else
-                Assert.Contains("02시 00분", times)
-            End If
-            Assert.Equal(now.AddDays(1).Day & "일", main.lvToday.Items(main.lvToday.Items.Count - 1).SubItems(4).Text)
+            Dim expected = bells.Where(Function(b) b > now AndAlso b.AddHours(-4).Date = day).OrderBy(Function(b) b)
+            Assert.Equal(expected.Select(Function(b) b.ToString("HH시 mm분 ") & b.Day & "일"),
+                         main.lvToday.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(1).Text & " " & i.SubItems(4).Text))
             main.Dispose()
         End Using
     End Sub

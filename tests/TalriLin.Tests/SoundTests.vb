@@ -4,18 +4,13 @@ Public Class SoundTests
         Return CBool(Ui.Field(main, "NowPlaying"))
     End Function
 
-    Private Shared Function Today() As Integer
-        Return CInt(DateTime.Now.DayOfWeek)
-    End Function
-
     <Fact>
     Public Sub TheScheduleRingsEachBellAtItsMinuteAndStopsAtTheEndOfTheFile()
-        Dim bell As DateTime = DateTime.Now.AddMinutes(1)
-        If bell.Hour < 4 OrElse bell.Date <> DateTime.Today Then Return ' the list changes day at 04:00
+        Dim bell As DateTime = ListMinute(2).AddMinutes(1)
         Using ui As New Ui()
             Dim main As TalriLin.frmZalmeriaMain = MainWindow(ui, setup:=Sub()
-                                                                         AddTime(Today(), bell.ToString("HH:mm"))
-                                                                         AddTime(Today(), "23:59", start:=False)
+                                                                         AddTime(bell)
+                                                                         AddTime(bell.AddMinutes(1), start:=False)
                                                                      End Sub)
             Ui.Run(main, "iconStart_Click")
             Ui.Run(main, "Timer1_Tick")
@@ -41,14 +36,15 @@ Public Class SoundTests
     <Fact>
     Public Sub RingTheNextBellNow()
         Using ui As New Ui()
+            Dim now As DateTime = ListMinute(2)
             Dim main As TalriLin.frmZalmeriaMain = MainWindow(ui, setup:=Sub()
-                                                                         AddTime(CInt(DateTime.Now.AddDays(1).DayOfWeek), "01:00")
-                                                                         AddTime(CInt(DateTime.Now.AddDays(1).DayOfWeek), "02:00")
+                                                                         AddTime(now.AddMinutes(1))
+                                                                         AddTime(now.AddMinutes(2))
                                                                      End Sub)
             Assert.Equal(2, main.lvToday.Items.Count)
             Ui.Run(main, "iconAlert_Click")
             Ui.Pump(300)
-            Assert.Equal("02시 00분", main.lvToday.Items.Cast(Of ListViewItem).Single().SubItems(1).Text)
+            Assert.Equal(now.AddMinutes(2).ToString("HH시 mm분"), main.lvToday.Items.Cast(Of ListViewItem).Single().SubItems(1).Text)
             Assert.True(Playing(main))
             main.Dispose()
         End Using
@@ -65,7 +61,7 @@ Public Class SoundTests
 
             main = MainWindow(ui, setup:=Sub()
                                              TalriLin.My.Settings.IS_START_ON_READY = True
-                                             AddTime(CInt(DateTime.Now.AddDays(1).DayOfWeek), "01:00")
+                                             AddTime(ListMinute(1).AddMinutes(1))
                                          End Sub)
             Assert.False(main.iconStart.Enabled)
             Assert.True(main.iconStop.Enabled)
