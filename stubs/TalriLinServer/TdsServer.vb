@@ -242,7 +242,7 @@ Friend Class TdsReader
                 If length = 0 Then Return DBNull.Value
                 Dim value As Byte() = Take(length)
                 If type = &H68 Then Return value(0) <> 0
-                Return If(length = 1, CLng(value(0)), If(length = 2, BitConverter.ToInt16(value, 0), If(length = 4, BitConverter.ToInt32(value, 0), BitConverter.ToInt64(value, 0))))
+                Return BitConverter.ToInt32(value, 0)
             Case &HA7, &HAF, &HE7 ' VARCHAR, CHAR, NVARCHAR
                 Word()
                 Take(5) ' collation
@@ -305,9 +305,6 @@ Friend Class TdsWriter
                 Case GetType(Long), GetType(Integer), GetType(Short), GetType(Byte)
                     types(i) = GetType(Integer)
                     Bytes(&H26, 4)
-                Case GetType(Double), GetType(Single), GetType(Decimal)
-                    types(i) = GetType(Double)
-                    Bytes(&H6D, 8)
                 Case GetType(DateTime) : Bytes(&H6F, 8)
                 Case Else
                     types(i) = GetType(String)
@@ -337,8 +334,6 @@ Friend Class TdsWriter
                             Dim time As DateTime = CDate(value)
                             Bytes(8) : Int(CInt((time.Date - New DateTime(1900, 1, 1)).TotalDays))
                             Bytes(BitConverter.GetBytes(CUInt(Math.Round(time.TimeOfDay.TotalMilliseconds * 3 / 10))))
-                        ElseIf types(i) Is GetType(Double) Then
-                            Bytes(8) : Bytes(BitConverter.GetBytes(CDbl(value)))
                         Else
                             Bytes(4) : Int(CInt(value))
                         End If

@@ -5,7 +5,7 @@ INSERT INTO Company (AdminCode, Id, UserPwd, PwdHint, Name, Tel, Mobile, Email, 
     CompanyAddress2, EndDate, RegDate)
 VALUES ('ALB2601', 'academy01', 'cda9402fa84dc0d3f03645f89f2878b9', 'Acad', '김선생', '0212345678',
     '01011112222', 'academy01@example.com', 1, '한빛학원', 0, '김선생', '123-45-67890', '교육서비스',
-    '학원', '서울시 중구 세종대로 1', '2층', '2026-01-31', '2025-12-01 09:00:00');
+    '학원', '서울시 중구 세종대로 1', '2층', '2025-12-01', '2025-12-01 09:00:00');
 INSERT INTO BankAccount VALUES (1, '국민은행', '123-45-6789-012', '(주)알리미', 0, 'http://www.kbstar.com');
 INSERT INTO BankAccount VALUES (2, '신한은행', '110-234-567890', '(주)알리미', 1, 'http://www.shinhan.com');
 INSERT INTO BankAccount VALUES (3, '우리은행', '1002-345-678901', '(주)알리미', 2, 'http://www.wooribank.com');
