@@ -32,7 +32,7 @@ Public Class AccountTests
             Assert.Equal("academy01", again.txtUserID.Text)
             Assert.Equal("Academy#2026", again.txtUserPwd.Text)
         Finally
-            Store("UPDATE Company SET EndDate = '2026-01-31' WHERE Id = 'academy01'")
+            Store("UPDATE Company SET EndDate = '2025-12-01' WHERE Id = 'academy01'")
             TalriLin.My.Settings.LOGIN_SAVE_ID = ""
             TalriLin.My.Settings.LOGIN_SAVE_PWD = ""
         End Try

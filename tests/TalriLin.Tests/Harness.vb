@@ -10,6 +10,7 @@ Friend Class Ui
     Public ReadOnly Messages As New List(Of String)
     Private ReadOnly handlers As New List(Of KeyValuePair(Of String, Action(Of Form)))
     Private ReadOnly timer As New Timer With {.Interval = 30}
+    Private failure As Exception
 
     Public Sub New()
         AddHandler timer.Tick, AddressOf Tick
@@ -39,8 +40,16 @@ Friend Class Ui
             If index >= 0 AndAlso (isBox OrElse handlers(index).Key <> "MessageBox") Then
                 Dim act As Action(Of Form) = handlers(index).Value
                 handlers.RemoveAt(index)
-                ' Posted, so that a message box that the action opens runs its own modal loop.
-                form.BeginInvoke(act, form)
+                ' Posted, so that a message box that the action opens runs its own modal loop. A
+                ' failed assert closes the form, and Dispose throws it.
+                form.BeginInvoke(New Action(Of Form)(Sub(f)
+                                                         Try
+                                                             act(f)
+                                                         Catch ex As Exception
+                                                             failure = If(failure, ex)
+                                                             f.DialogResult = DialogResult.Cancel
+                                                         End Try
+                                                     End Sub), form)
             ElseIf isBox Then
                 form.DialogResult = DialogResult.OK
             End If
@@ -49,6 +58,7 @@ Friend Class Ui
 
     Public Sub Dispose() Implements IDisposable.Dispose
         timer.Dispose()
+        If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
 
     ''' <summary>Runs a private handler or method of a form, as its control's event would.</summary>

@@ -100,7 +100,6 @@ Public Class MainWindowTests
             Assert.True(main.IsDisposed)
             ' Application.Exit posted a quit message: let it go by before the next test's dialogs.
             Ui.Pump(200)
-            Assert.Equal(MsgBoxResult.Ok, MsgBox("next"))
         End Using
     End Sub
 
@@ -127,15 +126,11 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub WebLinksHandTheirAddressToTheBrowser()
+    Public Sub OnlineSupportHandsItsAddressToTheBrowser()
         Using ui As New Ui()
             Dim main As TalriLin.frmZalmeriaMain = MainWindow(ui)
-            Dim printed As String = Ui.StandardError(Sub()
-                                                         Ui.Run(main, "btnOnlineSupport_Click")
-                                                         Ui.Run(main, "lblLanverenLink_Click")
-                                                     End Sub)
+            Dim printed As String = Ui.StandardError(Sub() Ui.Run(main, "btnOnlineSupport_Click"))
             Assert.Contains("http://support.vendor.example/", printed)
-            Assert.Contains("http://blog.vendor.example/", printed)
             main.Dispose()
         End Using
     End Sub

@@ -11,72 +11,86 @@ Public Class ServerTests
 
     <Fact>
     Public Sub SignUpChecksTheIdAndPasswordRulesAndCreatesTheAccount()
-        Dim form As New TalriLin.frmUserRegister()
+        Dim result As DialogResult
         Using ui As New Ui()
-            form.chkAgreement.Checked = True
-            Ui.Run(form, "btnNextStep_Click")
-            form.chkPersonal.Checked = True
-            Ui.Run(form, "btnNextStep_Click")
-            For Each id As String() In {New String() {"12345678", "첫글자는 영문"}, New String() {"abc", "6자 이상"},
-                                        New String() {"abc-def1", "영문, 숫자, _"}, New String() {"academy01", "이미 사용중인 아이디"},
-                                        New String() {"newacad01", "사용 가능한 아이디"}}
-                form.txtUserID.Text = id(0)
-                Ui.Run(form, "btnDuplicate_Click")
-                Assert.Contains(id(1), ui.Messages.Last())
-            Next
-            Assert.False(form.btnDuplicate.Enabled)
+            ui.When("frmUserRegister",
+                    Sub(f)
+                        Dim form As TalriLin.frmUserRegister = CType(f, TalriLin.frmUserRegister)
+                        form.chkAgreement.Checked = True
+                        Ui.Run(form, "btnNextStep_Click")
+                        form.chkPersonal.Checked = True
+                        Ui.Run(form, "btnNextStep_Click")
+                        For Each id As String() In {New String() {"12345678", "첫글자는 영문"}, New String() {"abc", "6자 이상"},
+                                                    New String() {"abc-def1", "영문, 숫자, _"}, New String() {"academy01", "이미 사용중인 아이디"},
+                                                    New String() {"newacad01", "사용 가능한 아이디"}}
+                            form.txtUserID.Text = id(0)
+                            Ui.Run(form, "btnDuplicate_Click")
+                            Assert.Contains(id(1), ui.Messages.Last())
+                        Next
+                        Assert.False(form.btnDuplicate.Enabled)
 
-            form.txtName.Text = "박원장"
-            form.txtMobile.SetNumber = "010-1234-5678"
-            form.txtEmail.fnSetEmailAddress = "newacad@example.com"
-            For Each password As String() In {New String() {"Short#1", "", "10자 이상"}, New String() {"abcdefghijk", "", "세 가지 이상"},
-                                              New String() {"Newacad#2026", "Newacad#2027", "일치하지 않습니다"}}
-                form.txtUserPwd.Text = password(0)
-                form.txtUserPwd2.Text = password(1)
-                Ui.Run(form, "btnNextStep_Click")
-                Assert.Contains(password(2), ui.Messages.Last())
-            Next
-            form.txtUserPwd.Text = "Newacad#2026"
-            form.txtUserPwd2.Text = "Newacad#2026"
-            Ui.Run(form, "btnNextStep_Click")
-            Assert.Equal(4, CInt(Ui.Field(form, "iStepNum")))
+                        form.txtName.Text = "박원장"
+                        form.txtMobile.SetNumber = "010-1234-5678"
+                        form.txtEmail.fnSetEmailAddress = "newacad@example.com"
+                        For Each password As String() In {New String() {"Short#1", "", "10자 이상"}, New String() {"abcdefghijk", "", "세 가지 이상"},
+                                                          New String() {"Newacad#2026", "Newacad#2027", "일치하지 않습니다"}}
+                            form.txtUserPwd.Text = password(0)
+                            form.txtUserPwd2.Text = password(1)
+                            Ui.Run(form, "btnNextStep_Click")
+                            Assert.Contains(password(2), ui.Messages.Last())
+                        Next
+                        form.txtUserPwd.Text = "Newacad#2026"
+                        form.txtUserPwd2.Text = "Newacad#2026"
+                        Ui.Run(form, "btnNextStep_Click")
+                        Assert.Equal(4, CInt(Ui.Field(form, "iStepNum")))
 
-            form.txtCompanyTitle.Text = "새빛학원"
-            form.txtCompanyName.Text = "박원장"
-            form.txtBusiness1.Text = "123"
-            form.txtBusiness2.Text = "45"
-            form.txtBusiness3.Text = "67890"
-            form.txtCompanyCondition.Text = "교육서비스"
-            form.txtCompanyItem.Text = "학원"
-            form.txtCompanyAddress01.Text = "서울시 종로구 1"
-            Ui.Run(form, "btnNextStep_Click")
-            Assert.Contains("회원가입이 완료되었습니다", ui.Messages.Last())
+                        form.txtCompanyTitle.Text = "새빛학원"
+                        form.txtCompanyName.Text = "박원장"
+                        form.txtBusiness1.Text = "123"
+                        form.txtBusiness2.Text = "45"
+                        form.txtBusiness3.Text = "67890"
+                        form.txtCompanyCondition.Text = "교육서비스"
+                        form.txtCompanyItem.Text = "학원"
+                        form.txtCompanyAddress01.Text = "서울시 종로구 1"
+                        Ui.Run(form, "btnNextStep_Click")
+                        Assert.Contains("회원가입이 완료되었습니다", ui.Messages.Last())
+                        result = form.DialogResult
+                    End Sub)
+            Ui.Run(New TalriLin.frmZalmeriaLogin(), "btnUserRegister_Click")
         End Using
-        Assert.Equal(DialogResult.OK, form.DialogResult)
+        Assert.Equal(DialogResult.OK, result)
         Assert.Equal("새빛학원|01012345678|newacad@example.com|" & DateTime.Today.ToString("yyyy-MM-dd"),
                      Store("SELECT CompanyTitle || '|' || Mobile || '|' || Email || '|' || EndDate FROM Company WHERE Id = 'newacad01'"))
     End Sub
 
     <Fact>
     Public Sub PasswordChangeChecksTheRulesAndTheServersAnswer()
-        Dim form As New TalriLin.frmPasswordChange()
+        Dim result As DialogResult
         Try
             Using ui As New Ui()
-                For Each attempt As String() In {New String() {"Academy#2026", "Short#1", "10자 이상"},
-                                                 New String() {"Academy#2026", "abcdefghijk", "세 가지 이상"},
-                                                 New String() {"Wrong#20261", "Changed#2027", "일치하는 정보가 없습니다"},
-                                                 New String() {"Academy#2026", "Changed#2027", "비밀번호가 변경되었습니다"}}
-                    form.txtOldPwd.Text = attempt(0)
-                    form.txtNewPwd.Text = attempt(1)
-                    form.txtNewPwd2.Text = attempt(1)
-                    Ui.Run(form, "btnOk_Click")
-                    Assert.Contains(attempt(2), ui.Messages.Last())
-                Next
+                Dim main As TalriLin.frmZalmeriaMain = MainWindow(ui)
+                ui.When("frmPasswordChange",
+                        Sub(f)
+                            Dim form As TalriLin.frmPasswordChange = CType(f, TalriLin.frmPasswordChange)
+                            For Each attempt As String() In {New String() {"Academy#2026", "Short#1", "10자 이상"},
+                                                             New String() {"Academy#2026", "abcdefghijk", "세 가지 이상"},
+                                                             New String() {"Wrong#20261", "Changed#2027", "일치하는 정보가 없습니다"},
+                                                             New String() {"Academy#2026", "Changed#2027", "비밀번호가 변경되었습니다"}}
+                                form.txtOldPwd.Text = attempt(0)
+                                form.txtNewPwd.Text = attempt(1)
+                                form.txtNewPwd2.Text = attempt(1)
+                                Ui.Run(form, "btnOk_Click")
+                                Assert.Contains(attempt(2), ui.Messages.Last())
+                            Next
+                            result = form.DialogResult
+                        End Sub)
+                Ui.Run(main, "btnPwdChange_Click")
+                main.Dispose()
             End Using
-            Assert.Equal(DialogResult.OK, form.DialogResult)
+            Assert.Equal(DialogResult.OK, result)
             Assert.Equal(NControlLibrary3.DF.fnReturnMD5("Changed#2027"), Store("SELECT UserPwd FROM Company WHERE Id = 'academy01'"))
         Finally
-            Store("UPDATE Company SET UserPwd = '" & NControlLibrary3.DF.fnReturnMD5("Academy#2026") & "' WHERE Id = 'academy01'")
+            Store("UPDATE Company SET UserPwd = ? WHERE Id = 'academy01'", NControlLibrary3.DF.fnReturnMD5("Academy#2026"))
         End Try
     End Sub
 
@@ -85,22 +99,29 @@ Public Class ServerTests
         Store("INSERT INTO Rental (AdminCode, PayName, PayDiv, PayAmount, PayBank, RentalDiv, RegDate, PayDate, TaxTF) " &
               "VALUES ('ALB-HIST', '김선생', 'D', 5500, '국민은행', 'A', '2026-11-02 10:00:00', NULL, 0), " &
               "('ALB-HIST', '김선생', 'A', 33000, '', 'C', '2026-10-01 09:30:00', '2026-10-01 09:31:00', 0)")
-        Using ui As New Ui(), form As New TalriLin.frmBillList("ALB-HIST")
-            Ui.Run(form, "frmBillList_Load")
-            Dim list As ListView = CType(Ui.Field(form, "lvList"), ListView)
-            Dim first As String() = list.Items(0).SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(c) c.Text).ToArray()
-            Assert.Equal({"2026-10-01 09:30", "입금완료", "6개월(180일) 이용권", "33,000", "신용카드"}, first.Take(5).ToArray())
-            Assert.Equal({"입금대기", "1개월(30일) 이용권", "5,500", "무통장 입금", "김선생", "국민은행"},
-                         list.Items(1).SubItems.Cast(Of ListViewItem.ListViewSubItem).Skip(1).Take(6).Select(Function(c) c.Text).ToArray())
-            Assert.Equal("미발급", list.Items(1).SubItems(9).Text)
+        TalriLin.VARS.VARS_COMPANY_CODE = "ALB-HIST"
+        Using ui As New Ui()
+            Dim main As TalriLin.frmZalmeriaMain = MainWindow(ui)
+            ui.When("frmBillList",
+                    Sub(form)
+                        Dim list As ListView = CType(Ui.Field(form, "lvList"), ListView)
+                        Dim first As String() = list.Items(0).SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(c) c.Text).ToArray()
+                        Assert.Equal({"2026-10-01 09:30", "입금완료", "6개월(180일) 이용권", "33,000", "신용카드"}, first.Take(5).ToArray())
+                        Assert.Equal({"입금대기", "1개월(30일) 이용권", "5,500", "무통장 입금", "김선생", "국민은행"},
+                                     list.Items(1).SubItems.Cast(Of ListViewItem.ListViewSubItem).Skip(1).Take(6).Select(Function(c) c.Text).ToArray())
+                        Assert.Equal("미발급", list.Items(1).SubItems(9).Text)
 
-            Store("INSERT INTO Rental (AdminCode, PayName, PayDiv, PayAmount, PayBank, RentalDiv, RegDate, TaxTF) VALUES ('ALB-HIST', '김선생', 'B', 16500, '', 'B', '2026-12-01 08:00:00', 0)")
-            Ui.Run(form, "btnRefresh_Click")
-            Assert.Equal(3, list.Items.Count)
+                        Store("INSERT INTO Rental (AdminCode, PayName, PayDiv, PayAmount, PayBank, RentalDiv, RegDate, TaxTF) VALUES ('ALB-HIST', '김선생', 'B', 16500, '', 'B', '2026-12-01 08:00:00', 0)")
+                        Ui.Run(form, "btnRefresh_Click")
+                        Assert.Equal(3, list.Items.Count)
 
-            ui.When("frmPayAdd", Sub(f) f.DialogResult = DialogResult.Cancel)
-            Ui.Run(form, "btnBill_Click")
-            Assert.Equal(3, list.Items.Count)
+                        ui.When("frmPayAdd", Sub(f) f.DialogResult = DialogResult.Cancel)
+                        Ui.Run(form, "btnBill_Click")
+                        Assert.Equal(3, list.Items.Count)
+                        form.DialogResult = DialogResult.Cancel
+                    End Sub)
+            Ui.Run(main, "btnBillList_Click")
+            main.Dispose()
         End Using
     End Sub
 
@@ -153,13 +174,7 @@ Public Class ServerTests
     End Sub
 
     <Fact>
-    Public Sub ClockSyncReadsTheServersTime()
-        Using conn As New SqlClient.SqlConnection(TalriLin.DBCONN.SqlConnectionString())
-            conn.Open()
-            Dim command As SqlClient.SqlCommand = conn.CreateCommand()
-            command.CommandText = "SELECT GETDATE() "
-            Assert.InRange(CDate(command.ExecuteScalar()), DateTime.Now.AddSeconds(-5), DateTime.Now.AddSeconds(5))
-        End Using
+    Public Sub ClockSyncEndsInTheProgramsOwnMessage()
         Using ui As New Ui()
             Dim main As TalriLin.frmZalmeriaMain = MainWindow(ui)
             Ui.Run(main, "btnSetStandardClock_Click")

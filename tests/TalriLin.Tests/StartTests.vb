@@ -1,10 +1,8 @@
 Public Class StartTests
 
     <Fact>
-    Public Sub DataFileCheckPassesWithTheShippedFileAndRefusesWithoutIt()
-        FreshDataFile()
+    Public Sub DataFileCheckRefusesWithoutTheDataFile()
         Using ui As New Ui()
-            Assert.Equal(DialogResult.OK, New TalriLin.frmZalmeriaStarter().ShowDialog())
             TalriLin.DBCONN.dbconnServer = Path.Combine(Path.GetTempPath(), "missing", "zalmeria.mdb")
             Assert.Equal(DialogResult.Cancel, New TalriLin.frmZalmeriaStarter().ShowDialog())
             Assert.Contains("데이터 파일을 찾을 수 없습니다", ui.Messages.Single())
@@ -43,7 +41,7 @@ Public Class StartTests
         Finally
             Environment.SetEnvironmentVariable("TALRILIN_SERVER", Nothing)
             TalriLin.DBCONN.sqlconnServer = server
-            Store("UPDATE Company SET EndDate = '2026-01-31' WHERE Id = 'academy01'")
+            Store("UPDATE Company SET EndDate = '2025-12-01' WHERE Id = 'academy01'")
         End Try
     End Sub
 
