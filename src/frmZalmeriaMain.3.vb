@@ -240,10 +240,9 @@ Partial Public Class frmZalmeriaMain
 
             With cmdSQL
                 ' The day runs from 04:00 to 03:59 of the next morning, so this query takes only
-                ' the day's rows from hour 4 on. Before 04:00 the day is still the one that began
-                ' at 04:00 yesterday. Rows before 04:00 are read by the second query, using the
-                ' next weekday. Access WEEKDAY gives Sunday as 1, so subtracting 1 matches
-                ' TableWeekday 0 to 6 starting on Sunday.
+                ' today's rows from hour 4 on. Rows before 04:00 are read by the second query,
+                ' using tomorrow's weekday. Access WEEKDAY gives Sunday as 1, so subtracting 1
+                ' matches TableWeekday 0 to 6 starting on Sunday.
                 .CommandText = "SELECT TableTime AS BellTime, StartOrStop, BellDivIdx " & _
                     "FROM TB_TimeTable " & _
                     "WHERE TableWeekday = WEEKDAY(@Today) - 1 AND HOUR(TableTime) > 3 AND TimeDiv=@TimeDiv " & _
@@ -252,7 +251,7 @@ Partial Public Class frmZalmeriaMain
                     .Clear()
                     ' OLE DB binds parameters by position, not by name. They must be added in the
                     ' order they appear in the SQL.
-                    .Add("@Today", OleDbType.Date).Value = Now.AddHours(-4)
+                    .Add("@Today", OleDbType.Date).Value = Now()
                     ' Needs a selected time division. With none, this line throws and the catch
                     ' below reports the error.
                     .Add("@TimeDiv", OleDbType.Integer).Value = DirectCast(cboTimeDiv.SelectedItem, COMBOLIST.clsMyList).CodeData
@@ -290,9 +289,8 @@ Partial Public Class frmZalmeriaMain
                         End If
 
                         ' Only bells strictly later than the current minute are listed. A bell set
-                        ' for the current minute is left out, and so are earlier bells. Before
-                        ' 04:00 all of these rows have passed.
-                        If Now.Hour > 3 AndAlso ((CType(dr.Item("BellTime"), Date).Hour * 60) + _
+                        ' for the current minute is left out, and so are earlier bells.
+                        If ((CType(dr.Item("BellTime"), Date).Hour * 60) + _
                                                 CType(dr.Item("BellTime"), Date).Minute) > ((Now.Hour * 60) + Now.Minute) Then
                             With lvToday.Items.Add(itemStr, itemImage)
                                 .UseItemStyleForSubItems = False
@@ -316,8 +314,10 @@ Partial Public Class frmZalmeriaMain
                 End If
                 dr.Close()
 
-                ' Same query for hours 0 to 3, but run against the next day's weekday. These rows
-                ' are added after the day's, so the list stays in ringing order past midnight.
+                ' Same query for hours 0 to 3, run against the weekday of the morning that ends
+                ' the day begun at 04:00: tomorrow's from 04:00 on, today's from 00:00 to 03:59.
+                ' From 04:00 on these rows are added after today's. Before 04:00 they come first,
+                ' so they are inserted ahead of the first query's rows, keeping their order.
                 .CommandText = "SELECT TableTime AS BellTime, StartOrStop, BellDivIdx " & _
                     "FROM TB_TimeTable " & _
                     "WHERE TableWeekday = WEEKDAY(@Today) - 1 AND HOUR(TableTime) < 4 AND TimeDiv=@TimeDiv " & _
@@ -330,6 +330,7 @@ Partial Public Class frmZalmeriaMain
 
                 dr = .ExecuteReader()
 
+                Dim earlyRows As Integer = 0
                 If dr.HasRows Then
                     Do While dr.Read()
                         If dr.Item("StartOrStop") Then
@@ -350,13 +351,12 @@ Partial Public Class frmZalmeriaMain
                             itemStr = "파일 없음"
                         End If
 
-                        ' Early-morning rows of the next day are added without the time check
-                        ' before midnight, because they all come after now. From 00:00 to 03:59
-                        ' only those later than the current minute are listed. Their day column
-                        ' is shown in blue.
+                        ' Early-morning rows are added without the time check from 04:00 on,
+                        ' because they all come after now. From 00:00 to 03:59 only those later
+                        ' than the current minute are listed. Their day column is shown in blue.
                         If Now.Hour > 3 OrElse ((CType(dr.Item("BellTime"), Date).Hour * 60) + _
                                                 CType(dr.Item("BellTime"), Date).Minute) > ((Now.Hour * 60) + Now.Minute) Then
-                        With lvToday.Items.Add(itemStr, itemImage)
+                        With lvToday.Items.Insert(IIf(Now.Hour < 4, earlyRows, lvToday.Items.Count), itemStr, itemImage)
                             .UseItemStyleForSubItems = False
                             .BackColor = itemBackColor
                             .Tag = (CType(dr.Item("BellTime"), Date).Hour * 60) + CType(dr.Item("BellTime"), Date).Minute
@@ -372,6 +372,7 @@ Partial Public Class frmZalmeriaMain
                             End With
 
                         End With
+                        earlyRows += 1
                         End If
                     Loop
                 End If

@@ -452,6 +452,7 @@ Partial Public Class frmZalmeriaMain
         End Try
 
         UpdateWeekdayList()
+        UpdateTimetableList()
     End Sub
 
     Private Sub btnTableInit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTableInit.Click
@@ -478,6 +479,7 @@ Partial Public Class frmZalmeriaMain
         End Try
 
         Call UpdateWeekdayList()
+        Call UpdateTimetableList()
     End Sub
 
     Private Sub btnScheduleSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnScheduleSave.Click

@@ -165,18 +165,16 @@ Friend Module Env
              weekday, "2026-01-05 " & time & ":00", If(start, 1, 0))
     End Sub
 
-    ''' <summary>Adds a bell at a time under its calendar weekday: the weekday that today's list reads
-    ''' for it, since the list's day runs from 04:00 to 03:59 of the next morning.</summary>
+    ''' <summary>Adds a bell at a time under its calendar weekday.</summary>
     Public Sub AddTime(ByVal time As DateTime, Optional ByVal start As Boolean = True)
         AddTime(CInt(time.DayOfWeek), time.ToString("HH:mm"), start)
     End Sub
 
-    ''' <summary>The current minute, once the minutes up to ahead fall in the list's day (a bell of
-    ''' 04:00 is not in the list of the day that ends then) and a few seconds of it remain.</summary>
-    Public Function ListMinute(Optional ByVal ahead As Integer = 0) As DateTime
+    ''' <summary>The current minute, once a few seconds of it remain.</summary>
+    Public Function ListMinute() As DateTime
         Do
             Dim now As DateTime = DateTime.Now
-            If now.Second < 55 AndAlso now.AddMinutes(ahead).AddHours(-4).Date = now.AddHours(-4).Date Then
+            If now.Second < 55 Then
                 Return now.Date.AddHours(now.Hour).AddMinutes(now.Minute)
             End If
             Ui.Pump(500)

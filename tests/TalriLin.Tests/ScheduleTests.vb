@@ -58,10 +58,26 @@ Public Class ScheduleTests
     End Sub
 
     <Fact>
-    Public Sub TimesAreAddedModifiedDeletedAndClearedInTheWeekdayLists()
+    Public Sub TimesAreAddedModifiedDeletedAndClearedInTheWeekdayAndTodaysLists()
+        Dim soon As DateTime = ListMinute().AddMinutes(5)
         Using ui As New Ui()
-            Dim main As TalriLin.frmZalmeriaMain = MainWindow(ui)
+            Dim main As TalriLin.frmZalmeriaMain = MainWindow(ui, setup:=Sub()
+                                                                         AddTime(soon)
+                                                                         AddTime(soon.AddMinutes(1))
+                                                                     End Sub)
             main.TabControl1.SelectedTab = main.TabPage2
+            Dim todays As Func(Of String()) = Function() main.lvToday.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(1).Text).ToArray()
+            Assert.Equal({soon.ToString("HH시 mm분"), soon.AddMinutes(1).ToString("HH시 mm분")}, todays())
+            Dim weekday As ListView = {main.lvSun, main.lvMon, main.lvTue, main.lvWed, main.lvThu, main.lvFri, main.lvSat}(soon.DayOfWeek)
+            weekday.Items(0).Selected = True
+            Ui.Run(main, "btnScheduleRemove_Click")
+            Assert.Equal({soon.AddMinutes(1).ToString("HH시 mm분")}, todays())
+            ui.Answer(DialogResult.Yes)
+            Ui.Run(main, "btnTableInit_Click")
+            Assert.Equal(0, main.lvSun.Items.Count + main.lvMon.Items.Count + main.lvTue.Items.Count + main.lvWed.Items.Count +
+                         main.lvThu.Items.Count + main.lvFri.Items.Count + main.lvSat.Items.Count)
+            Assert.Empty(todays())
+
             ui.When("frmZalmeriaScheduleAdd", Sub(f)
                                                   Dim add As TalriLin.frmZalmeriaScheduleAdd = CType(f, TalriLin.frmZalmeriaScheduleAdd)
                                                   add.dtpClassStart01.Value = DateTime.Today.AddHours(9)
@@ -94,30 +110,27 @@ Public Class ScheduleTests
             main.lvMon.Items(0).Selected = True
             Ui.Run(main, "btnScheduleRemove_Click")
             Assert.Equal({"09:45", "10:00", "10:50"}, main.lvMon.Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToArray())
-
-            ui.Answer(DialogResult.Yes)
-            Ui.Run(main, "btnTableInit_Click")
-            Assert.Equal(0, main.lvMon.Items.Count + main.lvSun.Items.Count)
             main.Dispose()
         End Using
     End Sub
 
     <Fact>
-    Public Sub TodaysListRunsFromFourToFourAndShowsOnlyLaterBells()
+    Public Sub TodaysListShowsTheComingBellsInRingingOrder()
         Using ui As New Ui()
             Dim main As TalriLin.frmZalmeriaMain = MainWindow(ui)
             Dim now As DateTime = ListMinute()
-            Dim day As DateTime = now.AddHours(-4).Date
-            ' The list's day runs from 04:00 to 03:59 of the next morning: its evening and early
-            ' morning, rows before and after it, and bells a minute before and after now, and a
-            ' minute after now tomorrow.
-            Dim bells As DateTime() = {day.AddHours(23).AddMinutes(59), day.AddDays(1).AddHours(2), day.AddHours(3.5),
-                                       day.AddDays(1).AddHours(5), now.AddMinutes(-1), now.AddMinutes(1), now.AddDays(1).AddMinutes(1)}
+            Dim today As DateTime = now.Date
+            ' Bells of today's and tomorrow's early morning, day and evening, and a minute before
+            ' and after now, and a minute after now tomorrow.
+            Dim bells As DateTime() = {today.AddHours(2), today.AddHours(5), today.AddHours(23).AddMinutes(59), today.AddDays(1).AddHours(1),
+                                       today.AddDays(1).AddHours(5), now.AddMinutes(-1), now.AddMinutes(1), now.AddDays(1).AddMinutes(1)}
             For Each bell As DateTime In bells
                 AddTime(bell)
             Next
             Ui.Run(main, "btnTodayRefresh_Click")
-            Dim expected = bells.Where(Function(b) b > now AndAlso b.AddHours(-4).Date = day).OrderBy(Function(b) b)
+            ' Later bells up to 04:00 tomorrow; before 04:00, those of today's date only.
+            Dim ends As DateTime = today.AddDays(1).AddHours(If(now.Hour < 4, 0, 4))
+            Dim expected = bells.Where(Function(b) b > now AndAlso b < ends).OrderBy(Function(b) b)
             Assert.Equal(expected.Select(Function(b) b.ToString("HH시 mm분 ") & b.Day & "일"),
                          main.lvToday.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(1).Text & " " & i.SubItems(4).Text))
             main.Dispose()

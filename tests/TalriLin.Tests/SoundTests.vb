@@ -6,7 +6,7 @@ Public Class SoundTests
 
     <Fact>
     Public Sub TheScheduleRingsEachBellAtItsMinuteAndStopsAtTheEndOfTheFile()
-        Dim bell As DateTime = ListMinute(2).AddMinutes(1)
+        Dim bell As DateTime = ListMinute().AddMinutes(1)
         Using ui As New Ui()
             Dim main As TalriLin.frmZalmeriaMain = MainWindow(ui, setup:=Sub()
                                                                          AddTime(bell)
@@ -36,7 +36,7 @@ Public Class SoundTests
     <Fact>
     Public Sub RingTheNextBellNow()
         Using ui As New Ui()
-            Dim now As DateTime = ListMinute(2)
+            Dim now As DateTime = ListMinute()
             Dim main As TalriLin.frmZalmeriaMain = MainWindow(ui, setup:=Sub()
                                                                          AddTime(now.AddMinutes(1))
                                                                          AddTime(now.AddMinutes(2))
@@ -61,7 +61,7 @@ Public Class SoundTests
 
             main = MainWindow(ui, setup:=Sub()
                                              TalriLin.My.Settings.IS_START_ON_READY = True
-                                             AddTime(ListMinute(1).AddMinutes(1))
+                                             AddTime(ListMinute().AddMinutes(1))
                                          End Sub)
             Assert.False(main.iconStart.Enabled)
             Assert.True(main.iconStop.Enabled)
