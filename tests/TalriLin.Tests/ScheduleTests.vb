@@ -120,8 +120,8 @@ Public Class ScheduleTests
             Dim main As TalriLin.frmZalmeriaMain = MainWindow(ui)
             Dim now As DateTime = ListMinute()
             Dim today As DateTime = now.Date
-            ' Bells of today's and tomorrow's early morning, day and evening, and a minute before
-            ' and after now, and a minute after now tomorrow.
+            ' Bells of today's early morning, day and evening, of tomorrow's early morning and day,
+            ' a minute before and after now, and a minute after now tomorrow.
             Dim bells As DateTime() = {today.AddHours(2), today.AddHours(5), today.AddHours(23).AddMinutes(59), today.AddDays(1).AddHours(1),
                                        today.AddDays(1).AddHours(5), now.AddMinutes(-1), now.AddMinutes(1), now.AddDays(1).AddMinutes(1)}
             For Each bell As DateTime In bells
