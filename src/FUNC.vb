@@ -128,7 +128,7 @@ Module FUNC
         End Try
 
         TargetCombo.Enabled = True
-        TargetCombo.SelectedIndex = 0
+        If TargetCombo.Items.Count > 0 Then TargetCombo.SelectedIndex = 0
     End Sub
 
 End Module

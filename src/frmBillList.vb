@@ -48,6 +48,7 @@ Public Class frmBillList
         If frmOpen.ShowDialog() = Windows.Forms.DialogResult.OK Then
             fnUpdateInfo_User_Fee(strAdminCode, Me.lvList)
         End If
+        frmOpen.Dispose()
     End Sub
 
 #End Region
@@ -146,8 +147,8 @@ Public Class frmBillList
                             lvItem.SubItems.Add("무통장 입금")
                     End Select
 
-                    lvItem.SubItems.Add(drDataRow("PayName"))
-                    lvItem.SubItems.Add(drDataRow("PayBank"))
+                    lvItem.SubItems.Add(drDataRow("PayName").ToString())
+                    lvItem.SubItems.Add(drDataRow("PayBank").ToString())
 
                     If IsDBNull(drDataRow("PayDate")) = True Then
                         lvItem.SubItems.Add("")
@@ -172,11 +173,11 @@ Public Class frmBillList
                     End If
                 Next
             End If
-            lvListItem.EndUpdate()
 
         Catch ex As Exception
             ErrorReports(Me.Text, ex.Message, ex.StackTrace)
         Finally
+            lvListItem.EndUpdate()
             Me.Cursor = Cursors.Default
         End Try
     End Sub

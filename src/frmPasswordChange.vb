@@ -64,7 +64,7 @@ Public Class frmPasswordChange
             sParameters(1) = New SqlClient.SqlParameter("@UserID", VARS.VARS_USER_ID)
             sParameters(2) = New SqlClient.SqlParameter("@OldPwd", NControlLibrary3.DF.fnReturnMD5(Me.txtOldPwd.Text))
             sParameters(3) = New SqlClient.SqlParameter("@UserPwd", NControlLibrary3.DF.fnReturnMD5(Me.txtNewPwd.Text))
-            sParameters(4) = New SqlClient.SqlParameter("@PwdHint", Me.txtNewPwd.Text.Substring(0, 4))
+            sParameters(4) = New SqlClient.SqlParameter("@PwdHint", String.Empty)
 
             nRetrunValue = CInt(DBCONN.fnGetZalmeriaExecProcScalar(strProcedureName, sParameters))
             If 1 = nRetrunValue Then

@@ -174,10 +174,10 @@ Partial Public Class frmUserRegister
                 Exit Sub
             End If
 
-            RequestURL = "http://www.velsaza.example/VelsazaService/kmc/kmcis_web_accreditation.asp?" _
+            RequestURL = "https://www.velsaza.example/VelsazaService/kmc/kmcis_web_accreditation.asp?" _
                        & "&cpid=YOUR_CP_ID&cpid=YOUR_CP_ID&urlCode=001005" _
                        & "&certNum=" & certNumber.ToString & "&date=" & Now.ToString("yyyyMMddHHmmss") _
-                       & "&tr_url=http://www.velsaza.example/VelsazaService/kmc/kmcis_web_result.asp&certMet=M"
+                       & "&tr_url=https://www.velsaza.example/VelsazaService/kmc/kmcis_web_result.asp&certMet=M"
 
             NiceCharge = New frmUserWeb(RequestURL)
 
@@ -234,6 +234,7 @@ Partial Public Class frmUserRegister
                 blnCheckId = CBool(cmdSQL.ExecuteScalar)
             Catch ex As Exception
                 COMMONFUNC.ErrorReports("알림이벨:아이디 중복체크(DB확인)", ex.Message, ex.StackTrace)
+                Exit Sub
             Finally
                 strConn.Close()
                 Me.Cursor = Cursors.Default

@@ -38,7 +38,7 @@ Partial Public Class frmUserRegister
             '광고코드를 생성한다.
             AdminCode = "ALB"
             AdminCode &= Strings.Right(Now.Year.ToString, 2)
-            AdminCode &= Now.Day.ToString.PadRight(2, "0") & rand.Next(0, 99).ToString.PadRight(2, "0") & txtUserID.Text.Substring(0, 1)
+            AdminCode &= Now.Day.ToString.PadLeft(2, "0") & rand.Next(0, 99).ToString.PadLeft(2, "0") & txtUserID.Text.Substring(0, 1)
         Catch ex As Exception
             Call ErrorReports("알림이벨:AdminCode생성", ex.Message, ex.StackTrace)
         End Try
@@ -53,7 +53,7 @@ Partial Public Class frmUserRegister
                 .Add("@AdminCode", SqlDbType.VarChar).Value = AdminCode
                 .Add("@UserId", SqlDbType.VarChar).Value = txtUserID.Text
                 .Add("@UserPwd", SqlDbType.VarChar).Value = NControlLibrary3.DF.fnReturnMD5(txtUserPwd.Text)
-                .Add("@PwdHint", SqlDbType.VarChar).Value = txtUserPwd.Text.Substring(0, 4)
+                .Add("@PwdHint", SqlDbType.VarChar).Value = String.Empty
                 .Add("@UserName", SqlDbType.VarChar).Value = txtName.Text
                 .Add("@Tel", SqlDbType.VarChar).Value = txtTel.SetNumber
                 .Add("@Mobile", SqlDbType.VarChar).Value = txtMobile.SetNumber

@@ -34,6 +34,7 @@ Public Class frmZalmeriaLogin
 
             If frmAddUserReg.ShowDialog() = Windows.Forms.DialogResult.OK Then
             End If
+            frmAddUserReg.Dispose()
 
         Catch ex As Exception
             ErrorReports("알림이벨:btnUserRegister_Click", ex.Message, ex.StackTrace)

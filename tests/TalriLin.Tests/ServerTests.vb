@@ -59,8 +59,26 @@ Public Class ServerTests
             Ui.Run(New TalriLin.frmZalmeriaLogin(), "btnUserRegister_Click")
         End Using
         Assert.Equal(DialogResult.OK, result)
-        Assert.Equal("새빛학원|01012345678|newacad@example.com|" & DateTime.Today.ToString("yyyy-MM-dd"),
-                     Store("SELECT CompanyTitle || '|' || Mobile || '|' || Email || '|' || EndDate FROM Company WHERE Id = 'newacad01'"))
+        ' No part of the password is stored as a hint.
+        Assert.Equal("새빛학원|01012345678|newacad@example.com|" & DateTime.Today.ToString("yyyy-MM-dd") & "|",
+                     Store("SELECT CompanyTitle || '|' || Mobile || '|' || Email || '|' || EndDate || '|' || PwdHint FROM Company WHERE Id = 'newacad01'"))
+
+        ' When the duplicate check fails, the ID is not reported free.
+        Store("ALTER TABLE Company RENAME TO SavedCompany")
+        Try
+            Using ui As New Ui()
+                ui.When("frmUserRegister", Sub(f)
+                                               CType(f, TalriLin.frmUserRegister).txtUserID.Text = "freshid01"
+                                               Ui.Run(f, "btnDuplicate_Click")
+                                               Assert.True(CType(f, TalriLin.frmUserRegister).btnDuplicate.Enabled)
+                                               f.DialogResult = DialogResult.Cancel
+                                           End Sub)
+                Ui.Run(New TalriLin.frmZalmeriaLogin(), "btnUserRegister_Click")
+                Assert.DoesNotContain(ui.Messages, Function(m) m.Contains("사용 가능한 아이디"))
+            End Using
+        Finally
+            Store("ALTER TABLE SavedCompany RENAME TO Company")
+        End Try
     End Sub
 
     <Fact>
@@ -88,7 +106,7 @@ Public Class ServerTests
                 main.Dispose()
             End Using
             Assert.Equal(DialogResult.OK, result)
-            Assert.Equal(NControlLibrary3.DF.fnReturnMD5("Changed#2027"), Store("SELECT UserPwd FROM Company WHERE Id = 'academy01'"))
+            Assert.Equal(NControlLibrary3.DF.fnReturnMD5("Changed#2027") & "|", Store("SELECT UserPwd || '|' || PwdHint FROM Company WHERE Id = 'academy01'"))
         Finally
             Store("UPDATE Company SET UserPwd = ? WHERE Id = 'academy01'", NControlLibrary3.DF.fnReturnMD5("Academy#2026"))
         End Try
@@ -98,7 +116,7 @@ Public Class ServerTests
     Public Sub PurchaseHistoryShowsEachRequestWithItsStateAndRefreshes()
         Store("INSERT INTO Rental (AdminCode, PayName, PayDiv, PayAmount, PayBank, RentalDiv, RegDate, PayDate, TaxTF) " &
               "VALUES ('ALB-HIST', '김선생', 'D', 5500, '국민은행', 'A', '2026-11-02 10:00:00', NULL, 0), " &
-              "('ALB-HIST', '김선생', 'A', 33000, '', 'C', '2026-10-01 09:30:00', '2026-10-01 09:31:00', 0)")
+              "('ALB-HIST', '김선생', 'A', 33000, NULL, 'C', '2026-10-01 09:30:00', '2026-10-01 09:31:00', 0)")
         TalriLin.VARS.VARS_COMPANY_CODE = "ALB-HIST"
         Using ui As New Ui()
             Dim main As TalriLin.frmZalmeriaMain = MainWindow(ui)
@@ -160,6 +178,21 @@ Public Class ServerTests
 
     <Fact>
     Public Sub PayingByCardOpensThePaymentPage()
+        ' With no account to pick, the pay window still lists its services.
+        Store("CREATE TABLE Saved AS SELECT * FROM BankAccount")
+        Store("DELETE FROM BankAccount")
+        Try
+            Using ui As New Ui()
+                Dim noAccount As New TalriLin.frmPayAdd()
+                noAccount.Show()
+                Assert.Equal(3, noAccount.lvService.Items.Count)
+                noAccount.Dispose()
+            End Using
+        Finally
+            Store("INSERT INTO BankAccount SELECT * FROM Saved")
+            Store("DROP TABLE Saved")
+        End Try
+
         Dim form As New TalriLin.frmPayAdd()
         Using ui As New Ui()
             form.Show()
