@@ -134,10 +134,12 @@ Partial Public Class frmZalmeriaMain
                     End If
 
                 End If
-                ' Application.Exit returns to this method, so the error report below still runs.
+                ' Application.Exit returns to this method, so the error report below still runs,
+                ' and the set-up that needs the player ends here.
                 Application.Exit()
 
                 ErrorReports(Me.Text, ex.Message, ex.StackTrace)
+                Exit Sub
             End Try
 
             Try
@@ -398,11 +400,10 @@ Partial Public Class frmZalmeriaMain
                 ' PlayerFilename is set as a side effect of this check.
                 If lvItem.SubItems.Item(2).Text = BellDivIdx Then
                     PlayerFilename = lvItem.SubItems(1).Text
+                    flag = File.Exists(PlayerFilename)
                     Exit For
                 End If
             Next
-
-            flag = File.Exists(PlayerFilename)
         Catch ex As Exception
             ErrorReports(Me.Text, ex.Message, ex.StackTrace)
         End Try

@@ -351,6 +351,7 @@ Partial Public Class frmZalmeriaMain
                 Call UpdateWeekdayList()
                 UpdateTimetableList()
             End If
+            f.Dispose()
         Catch ex As Exception
             ErrorReports(Me.Text, ex.Message, ex.StackTrace)
         End Try

@@ -159,6 +159,8 @@ Partial Public Class frmZalmeriaMain
         Dim strCurrentTimeH As String = String.Empty
         Dim strCurrentTimeN As String = String.Empty
         Dim strCurrentTimeS As String = String.Empty
+        ' The minute whose schedule has been checked.
+        Static intCheckedMinute As Integer = -1
 
         Try
             'Update current time
@@ -200,9 +202,11 @@ Partial Public Class frmZalmeriaMain
             If ZalmeriaStart = True Then
                 'Check schedule
                 Dim boolCheckScheduleRental As Boolean
-                ' The schedule is checked only on the tick that lands on second 0. Each item's Tag
-                ' holds minutes since midnight, so 09:40 matches 580.
-                If Now.Second = 0 Then
+                ' The schedule is checked on the first tick of each minute: at second 0, or just
+                ' after it when the timer runs late. Each item's Tag holds minutes since midnight,
+                ' so 09:40 matches 580.
+                If Now.Minute <> intCheckedMinute Then
+                    intCheckedMinute = Now.Minute
                     boolCheckScheduleRental = False
                     For Each lvSchedule As ListViewItem In lvToday.Items
                         Dim intCurrentTime As Integer = Now.Hour * 60 + Now.Minute
@@ -286,7 +290,7 @@ Partial Public Class frmZalmeriaMain
                                 nTemp = nTemp - ((6 - nIntervalTime) * 10)
                                 nTemp = nTemp * 100
                                 If nTemp < -10000 Then nTemp = -10000
-                                mMixers.Lines(0).Volume = intMaxVolume / 100 * nTemp + intMinVolume
+                                Player.Volume = nTemp
                             End If
                         End If
                     End If
@@ -295,6 +299,9 @@ Partial Public Class frmZalmeriaMain
                     If CInt(Player.CurrentPosition) = CInt(Player.Duration) Or _
                     (My.Settings.SAME_BELL_TIME > 0 And CInt(Player.CurrentPosition) = My.Settings.SAME_BELL_TIME) Then
                         PlayerStop()
+                        ' A preview that ends by itself leaves its button ready to play again.
+                        TestPlaying = False
+                        btnBellPlay.Text = "듣기"
                         ' This restores the player volume to the configured level after a fade, on
                         ' the same scale as the fade.
                         Player.Volume = (My.Settings.PLAYER_VOLUME - 100) * 100
@@ -373,10 +380,15 @@ Partial Public Class frmZalmeriaMain
 
 
     ''' <summary>
-    ''' This overload exists so PlayerPlay can be used as a thread start without arguments.
+    ''' This overload exists so PlayerPlay can be used as a thread start without arguments. It
+    ''' hands the file to the window's thread, which owns the player and the controls.
     ''' </summary>
     Private Sub PlayerPlay()
-        PlayerPlay(PlayerFilename)
+        Try
+            Me.Invoke(New Action(Of String)(AddressOf PlayerPlay), PlayerFilename)
+        Catch ex As Exception
+            ErrorReports(Me.Text, ex.Message, ex.StackTrace)
+        End Try
     End Sub
 
     Private Sub PlayerPlay(ByVal SoundFile As String)

@@ -283,7 +283,7 @@ Partial Public Class frmZalmeriaMain
             ByVal e As System.EventArgs _
             ) Handles lblSecUP.Click
         Try
-            If iCountSec = 60 Then
+            If iCountSec = 59 Then
                 Exit Sub
             End If
 

@@ -14,6 +14,14 @@ Public Class MainWindowTests
                 main.Dispose()
             End Using
         Next
+
+        ' Without a player the window says so and goes no further.
+        Using ui As New Ui()
+            Dim main As TalriLin.frmZalmeriaMain = MainWindow(ui, setup:=Sub() File.Delete(Path.Combine(Application.StartupPath, "data", "sample.mp3")))
+            Assert.Contains("다이렉트X가 설치되지 않았습니다", ui.Messages.Single())
+            Assert.False(main.Timer1.Enabled)
+            main.Dispose()
+        End Using
     End Sub
 
     <Fact>

@@ -133,6 +133,12 @@ Public Class ScheduleTests
             Dim expected = bells.Where(Function(b) b > now AndAlso b < ends).OrderBy(Function(b) b)
             Assert.Equal(expected.Select(Function(b) b.ToString("HH시 mm분 ") & b.Day & "일"),
                          main.lvToday.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(1).Text & " " & i.SubItems(4).Text))
+
+            ' A bell whose sound is not in the bell list is marked, though a row with a sound comes before it.
+            Data("INSERT INTO TB_TimeTable (TimeDiv, TableWeekday, TableTime, StartOrStop, BellDivIdx) VALUES (1, ?, ?, 1, 99)",
+                 CInt(now.AddMinutes(2).DayOfWeek), "2026-01-05 " & now.AddMinutes(2).ToString("HH:mm") & ":00")
+            Ui.Run(main, "btnTodayRefresh_Click")
+            Assert.Equal("파일 없음", main.lvToday.Items.Cast(Of ListViewItem).Single(Function(i) i.SubItems(3).Text = "99").Text)
             main.Dispose()
         End Using
     End Sub

@@ -16,7 +16,9 @@ Public Class SoundTests
             Ui.Run(main, "Timer1_Tick")
             Assert.Equal("다음 알림 스케줄은 " & bell.ToString("HH시 mm분") & " 입니다.", main.lblStatus.Text)
             Assert.True(main.pnlRemindTime.Visible)
-            While DateTime.Now.Minute <> bell.Minute
+            ' No tick lands on second 0 of the bell's minute: the first one after it rings the bell.
+            main.Timer1.Stop()
+            While DateTime.Now < bell.AddSeconds(1.5)
                 Ui.Pump(50)
             End While
             Ui.Run(main, "Timer1_Tick")
@@ -82,6 +84,13 @@ Public Class SoundTests
             Ui.Run(main, "btnBellPlay_Click")
             Assert.Equal("멈춤", main.btnBellPlay.Text)
             Assert.True(Playing(main))
+            ' Cross-fade in the last seconds lowers the player's volume and leaves the mixer line's.
+            Dim line As WaveLib.AudioMixer.MixerLine = CType(Ui.Field(main, "mMixers"), WaveLib.AudioMixer.Mixer).Lines(0)
+            Dim lineVolume As Integer = line.Volume
+            main.chkCrossFade.Checked = True
+            Ui.Run(main, "Timer1_Tick")
+            Assert.True(CType(Ui.Field(main, "Player"), Microsoft.DirectX.AudioVideoPlayback.Audio).Volume < 0)
+            Assert.Equal(lineVolume, line.Volume)
             Ui.Run(main, "btnBellPlay_Click")
             Assert.Equal("듣기", main.btnBellPlay.Text)
             Assert.False(Playing(main))
