@@ -10,7 +10,7 @@ Module DBCONN
     Dim dbconnPWD As String = "<ACCESS_DB_PASSWORD>"
 
     Public dbconnServer As String = Application.StartupPath & "\data\zalmeria.mdb"
-    Public srk As RegistryKey = Registry.LocalMachine.CreateSubKey("SOFTWARE").CreateSubKey("Microsoft").CreateSubKey("Windows").CreateSubKey("CurrentVersion").CreateSubKey("run")
+    Public srk As RegistryKey = Registry.CurrentUser.CreateSubKey("SOFTWARE").CreateSubKey("Microsoft").CreateSubKey("Windows").CreateSubKey("CurrentVersion").CreateSubKey("run")
 
     ' SQL 비밀번호
     Private sqlconnID As String = "jkighfdecia`d^]b[Z]^WWZTWSRSOOSTKOHIJNEFBC"
@@ -67,7 +67,7 @@ Module DBCONN
                                         ByVal ParamArray pa As SqlClient.SqlParameter() _
                                         ) As DataTable
         Dim dtTemp As New DataTable
-        Dim sqlConn As New SqlConnection(ConnectionString)
+        Dim sqlConn As New SqlConnection(SqlConnectionString)
         Try
             Dim dataAdapter As New SqlDataAdapter(strProc, sqlConn)
             dataAdapter.SelectCommand.CommandType = CommandType.StoredProcedure

@@ -232,7 +232,7 @@ Public Class frmOnlineRegister
                 Player.Stop()
             Else
                 Call PlayerPlay()
-                NowPlaying = True
+                NowPlaying = Player IsNot Nothing
             End If
         Catch ex As Exception
             COMMONFUNC.ErrorReports(Me.Text, ex.Message, ex.StackTrace)

@@ -159,7 +159,7 @@ Public Class ucBellItem
 
         dIdx = BellMp3File.Split("/").Length - 1
         DownFile = BellMp3File.Split("/")(dIdx)
-        downUri = BellMp3File.Replace(DownFile, "")
+        downUri = BellMp3File.Remove(BellMp3File.Length - DownFile.Length)
         downUri = downUri.TrimEnd("/")
 
 
