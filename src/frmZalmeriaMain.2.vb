@@ -1,4 +1,0 @@
-Partial Public Class frmZalmeriaMain
-    Inherits System.Windows.Forms.Form
-
-End Class
