@@ -9,20 +9,6 @@ Imports Microsoft.DirectX.AudioVideoPlayback
 Partial Public Class frmZalmeriaMain
     Inherits System.Windows.Forms.Form
 
-    '알리미 데이터베이스 개체
-
-    '메인 알리미 시작 여부
-
-    '알리미 플레이어
-
-    '벨 정보 저장
-
-    '선택된 벨소리 정보 리스트 번호
-    '선택된 벨 정보 번호
-    '선택된 저장 파일명
-
-    '폼 로딩 완료 체크
-
     Private Sub UpdateTimeDiv()
         ' The flag stays False while the combo is cleared and refilled, so code that checks it can
         ' tell the list is changing. It is set back to True even if the query fails.

@@ -164,9 +164,11 @@ Partial Class frmZalmeriaMain
     Friend WithEvents btnBillList As NControlLibrary3.VistaControls.VistaButton
     Friend WithEvents ColumnHeader15 As System.Windows.Forms.ColumnHeader
 
+    '알리미 데이터베이스 개체
     Private strConn As New OleDbConnection(DBCONN.ConnectionString())
     Private cmdSQL As OleDbCommand = strConn.CreateCommand()
     Private dr As OleDbDataReader
+    '메인 알리미 시작 여부
     Private ZalmeriaStart As Boolean = False
     Private StartUpStatus As Boolean = False
     Private ShutdownPreserve As Boolean = False
@@ -180,22 +182,29 @@ Partial Class frmZalmeriaMain
     Private Const EWX_POWEROFF As Short = 8
 
     Private PlayerFilename As String = ""
+    '알리미 플레이어
     Private Player As Audio
+    ' Volume Controls.
     Private mMixers As Mixer = Nothing
     Private intMinVolume As Integer = 0
     Private intMaxVolume As Integer = 0
     Private NowPlaying As Boolean = False
     Private TestPlaying As Boolean = False
+    '벨 정보 저장
     Private bi(99) As ucBellItem
     Private MaxBellFileCount As Integer = 0
+    '선택된 벨소리 정보 리스트 번호
     Private CurrentList As Integer = -1
+    '선택된 벨 정보 번호
     Private Idx As Integer = 0
     Private iCountMin As Integer = 0
     Private strMin As String = String.Empty
     Private iCountSec As Integer = 0
     Private strSec As String = String.Empty
     Private ZalmeriaFilename As String = Application.StartupPath & "\data\countdown.wav"
+    '선택된 저장 파일명
     Private strSaveFile As String = Application.StartupPath & "\data\zalmeria.mdb"
+    '폼 로딩 완료 체크
     Private FormLoadComplete As Boolean = False
 
     Private imgDateNum As Image() = {My.Resources.Date_0, My.Resources.Date_1, My.Resources.Date_2, My.Resources.Date_3, My.Resources.Date_4, My.Resources.Date_5, My.Resources.Date_6, My.Resources.Date_7, My.Resources.Date_8, My.Resources.Date_9}

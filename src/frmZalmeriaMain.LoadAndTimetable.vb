@@ -9,8 +9,6 @@ Imports NControlLibrary3
 Partial Public Class frmZalmeriaMain
     Inherits System.Windows.Forms.Form
 
-    ' Volume Controls.
-
     Private Sub frmZalmeriaMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         '팝업 설정
         My.Settings.PROGRAM_POPUP_SHOW_TODAY = DF_NOTICE.fnNewPopupCheck_XML("TALRILIN", My.Settings.PROGRAM_POPUP_SHOW_TODAY)

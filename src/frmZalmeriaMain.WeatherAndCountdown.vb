@@ -3,13 +3,6 @@ Imports System.Xml
 Partial Public Class frmZalmeriaMain
     Inherits System.Windows.Forms.Form
 
-#Region "INI"
-
-#End Region
-
-#Region "CONTROLS"
-#End Region
-
 #Region "WEATHERINFO"
     Private Sub UpdateInfo_Weather()
         Dim DsTenki As New DataSet("ObjectList")
