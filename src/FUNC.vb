@@ -61,8 +61,8 @@ Module FUNC
         End Try
 
         Try
-            strProgram = Application.ProductName.ToString
-            strVersion = Application.ProductVersion.ToString
+            strProgram = Application.ProductName
+            strVersion = Application.ProductVersion
         Catch ex As Exception
             Call ErrorReports("알림이벨:WritingSystemLog:GetProductInformation", ex.Message, ex.StackTrace)
         End Try

@@ -42,8 +42,6 @@ Public Class frmGetVelsazaInfo
             Exit Sub
         End If
 
-        Dim iLoop As Integer = 0
-
     End Sub
 
     ''' <summary>

@@ -59,9 +59,7 @@ Public Class frmPayAdd
     End Sub
     Private Sub sbVelsazaIdCheck()
         Try
-            Dim ReturnValue As Integer
             Cursor = Cursors.WaitCursor
-            ReturnValue = 0
             strConn.Open()
             cmdSQL.CommandType = CommandType.StoredProcedure
             cmdSQL.CommandText = "SP_TALRILIN_VELSAZA_ID_CHECK"

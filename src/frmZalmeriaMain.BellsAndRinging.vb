@@ -201,13 +201,11 @@ Partial Public Class frmZalmeriaMain
         Try
             If ZalmeriaStart = True Then
                 'Check schedule
-                Dim boolCheckScheduleRental As Boolean
                 ' The schedule is checked on the first tick of each minute: at second 0, or just
                 ' after it when the timer runs late. Each item's Tag holds minutes since midnight,
                 ' so 09:40 matches 580.
                 If Now.Minute <> intCheckedMinute Then
                     intCheckedMinute = Now.Minute
-                    boolCheckScheduleRental = False
                     For Each lvSchedule As ListViewItem In lvToday.Items
                         Dim intCurrentTime As Integer = Now.Hour * 60 + Now.Minute
                         If CInt(lvSchedule.Tag) = intCurrentTime Then
@@ -217,7 +215,6 @@ Partial Public Class frmZalmeriaMain
                             ' countdown. Exit For leaves right away, so the loop never continues
                             ' over the changed collection, and at most one bell fires per minute.
                             lvSchedule.Remove()
-                            boolCheckScheduleRental = True
                             Exit For
                         End If
                     Next

@@ -37,7 +37,6 @@ Partial Public Class frmZalmeriaMain
         '열람기간 계산
         '열람기간이 6일 이하일 경우는 주황색으로 표시
         '열람기간이 2일 이하일 경우는 빨간색으로 표시
-        i = 0
         ' Counts the end date itself as a day. If the end date is tomorrow, DateDiff gives 1 and
         ' the label shows 2 days. If it is today, the label shows 1 day. 2 days or fewer is red, 3
         ' to 6 days is orange.

@@ -55,23 +55,21 @@ Partial Public Class frmZalmeriaMain
             ' Every table and row lookup from here on throws if the response lacks the "condition"
             ' or "forecast" table or its first row. The Catch below then shows the load-failure
             ' text.
-            strTenkiText = CStr(DsTenki.Tables("condition").Rows(0)("text").ToString)
-            strTenkiOndo = CStr( _
-                fnWeatherChange(DsTenki.Tables("condition").Rows(0)("temp")) _
-                )
+            strTenkiText = DsTenki.Tables("condition").Rows(0)("text").ToString
+            strTenkiOndo = fnWeatherChange(DsTenki.Tables("condition").Rows(0)("temp"))
 
             ' This takes the part after the first comma, trims it, splits it on single spaces and
             ' keeps the fourth token. A date string with fewer tokens throws an index error, which
             ' is handled by the Catch below.
-            strTenkiDate = CStr(DsTenki.Tables("condition").Rows(0)("date").ToString.Split(",")(1).Trim.Split(" ")(3).Trim)
-            strTenkiLow_today = CStr(DsTenki.Tables("forecast").Rows(0)("low").ToString)
-            strTenkiHigh_today = CStr(DsTenki.Tables("forecast").Rows(0)("high").ToString)
-            strTenkiText_today = CStr(DsTenki.Tables("forecast").Rows(0)("text").ToString)
+            strTenkiDate = DsTenki.Tables("condition").Rows(0)("date").ToString.Split(",")(1).Trim.Split(" ")(3).Trim
+            strTenkiLow_today = DsTenki.Tables("forecast").Rows(0)("low").ToString
+            strTenkiHigh_today = DsTenki.Tables("forecast").Rows(0)("high").ToString
+            strTenkiText_today = DsTenki.Tables("forecast").Rows(0)("text").ToString
 
 
             ' The column is read by position, not by name, so the code value depends on the column
             ' order of the parsed table.
-            strTenkiCode = CStr(DsTenki.Tables("condition").Rows(0)(1).ToString)
+            strTenkiCode = DsTenki.Tables("condition").Rows(0)(1).ToString
             ' The numeric condition code picks one of six icons in the label's image list. Codes
             ' not listed here fall to the same icon as the clear group.
             Select Case strTenkiCode
@@ -212,7 +210,7 @@ Partial Public Class frmZalmeriaMain
     ''' Callers may pass strings or row fields, and a non-numeric value throws during conversion.
     ''' </summary>
     Private Function fnWeatherChange(ByVal inWeather As Double) As String
-        Return Format((inWeather - 32) / 1.8, "0.0").ToString & "℃"
+        Return Format((inWeather - 32) / 1.8, "0.0") & "℃"
     End Function
 #End Region
 

@@ -8,7 +8,7 @@ Public Module DF
 
     ''' <summary>The number with thousands separators ("16500" gives "16,500").</summary>
     Public Function fnFormatComma(ByVal value As String) As String
-        Dim digits As String = CStr(value).Replace(",", "").Trim
+        Dim digits As String = value.Replace(",", "").Trim
         If digits.Length = 0 OrElse Not IsNumeric(digits) Then Return digits
         Return CDec(digits).ToString("#,##0.##")
     End Function
