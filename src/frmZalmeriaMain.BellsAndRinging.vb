@@ -350,16 +350,16 @@ Partial Public Class frmZalmeriaMain
         End Try
     End Sub
 
-    Private Sub SoundCall(ByVal x As Short)
+    Private Sub SoundCall(ByVal BellDivIdx As Short)
         Try
             For Each SoundFileSearch As ListViewItem In lvBell.Items
-                If SoundFileSearch.SubItems(2).Text = x Then
+                If SoundFileSearch.SubItems(2).Text = BellDivIdx Then
                     PlayerFilename = SoundFileSearch.SubItems(1).Text
                     Exit For
                 End If
             Next
-            ' If no bell matches x, PlayerFilename keeps the file from the previous call. The
-            ' sample file is used only while the field is still empty.
+            ' If no bell matches BellDivIdx, PlayerFilename keeps the file from the previous call.
+            ' The sample file is used only while the field is still empty.
             If PlayerFilename.Length = 0 Then PlayerFilename = Application.StartupPath + "\data\sample.mp3"
             If File.Exists(PlayerFilename) = False Then Exit Sub
             ' The thread uses the parameterless overload, which reads PlayerFilename, so the field
