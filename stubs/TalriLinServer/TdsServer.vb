@@ -8,7 +8,7 @@
 Public Class TdsServer
     Private Shared ReadOnly Korean As Encoding = Encoding.GetEncoding(949)
     ' Korean_Wansung_CI_AS: LCID 0x0412, ignore case, kana and width; sort id 0.
-    Private Shared ReadOnly Collation As Byte() = {&H12, &H4, &HD0, 0, 0}
+    Friend Shared ReadOnly Collation As Byte() = {&H12, &H4, &HD0, 0, 0}
 
     Private ReadOnly storePath As String
     Private ReadOnly procedures As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
@@ -308,7 +308,7 @@ Friend Class TdsWriter
                 Case GetType(DateTime) : Bytes(&H6F, 8)
                 Case Else
                     types(i) = GetType(String)
-                    Bytes(&HE7) : Word(8000) : Bytes(&H12, &H4, &HD0, 0, 0)
+                    Bytes(&HE7) : Word(8000) : Bytes(TdsServer.Collation)
             End Select
             BVarChar(names(i))
         Next
